@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuConnect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDisconnect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCommSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents cmdConnect As System.Windows.Forms.Button
+    Friend WithEvents lblVersionNumber As System.Windows.Forms.Label
+    Friend WithEvents lblConnected As System.Windows.Forms.Label
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdStopAllSMPG10 As System.Windows.Forms.Button
+    Friend WithEvents cmdStopSoftSMPG10 As System.Windows.Forms.Button
+    Friend WithEvents cmdGoSMPG10 As System.Windows.Forms.Button
+    Friend WithEvents optProfile2SMPG10 As System.Windows.Forms.RadioButton
+    Friend WithEvents optProfile1SMPG10 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtSendMaxSMPG10 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSendBaseSMPG10 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSendAccelSMPG10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmdSendAccelSMPG10 As System.Windows.Forms.Button
+    Friend WithEvents cmdSendBaseSMPG10 As System.Windows.Forms.Button
+    Friend WithEvents cmdSendMaxSMPG10 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdStopAllOBRIDEX30 As System.Windows.Forms.Button
+    Friend WithEvents cmdStopSoftOBRIDEX30 As System.Windows.Forms.Button
+    Friend WithEvents cmdGoOBRIDEX30 As System.Windows.Forms.Button
+    Friend WithEvents optProfile2OBRIDEX30 As System.Windows.Forms.RadioButton
+    Friend WithEvents optProfile1OBRIDEX30 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtSendCompleteOBRIDEX30 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSendIndexOBRIDEX30 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSendMaxOBRIDEX30 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSendBaseOBRIDEX30 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSendAccelOBRIDEX30 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cmdSendAccelOBRIDEX30 As System.Windows.Forms.Button
+    Friend WithEvents cmdSendCompleteOBRIDEX30 As System.Windows.Forms.Button
+    Friend WithEvents cmdSendBaseOBRIDEX30 As System.Windows.Forms.Button
+End Class
