@@ -18,7 +18,9 @@ Module MotorUnit
     Dim ErrorCode As String = "0"
 
     Sub Main(ByVal Args() As String)
-        Dim Port As New IO.FileStream(Args(0), IO.FileMode.Open, IO.FileAccess.ReadWrite)
+        ' One stream for each way: a single read-write stream on a terminal sends its read buffer back.
+        Dim Port As New IO.FileStream(Args(0), IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+        Dim Reply As New IO.FileStream(Args(0), IO.FileMode.Open, IO.FileAccess.Write, IO.FileShare.ReadWrite)
         Dim Frame As New Text.StringBuilder
         Dim Answer As String
         Dim Letter As Char
@@ -45,8 +47,8 @@ Module MotorUnit
             Frame.Clear()
             If Answer IsNot Nothing Then
                 Dim Bytes() As Byte = Text.Encoding.ASCII.GetBytes(Answer & vbCrLf)
-                Port.Write(Bytes, 0, Bytes.Length)
-                Port.Flush()
+                Reply.Write(Bytes, 0, Bytes.Length)
+                Reply.Flush()
             End If
         Loop
     End Sub
