@@ -127,6 +127,10 @@ Module TabLoad
         frmMain.cmdStopAllOBRIDEX30.TabStop = True
         frmMain.optCWSMSI30.TabStop = True
         frmMain.optCCWSMSI30.TabStop = True
+        frmMain.optRes1OBRIDEX30.TabStop = True
+        frmMain.optRes2OBRIDEX30.TabStop = True
+        frmMain.optRes4OBRIDEX30.TabStop = True
+        frmMain.optRes8OBRIDEX30.TabStop = True
         ' cmdAxisSelect and cmdAxisDefine have no model suffix. In this module only the two OBRIDEX30
         ' routines set their tab stops, so any change to these two must be made in both routines.
         frmMain.cmdAxisSelect.TabStop = True

@@ -85,7 +85,7 @@ Partial Public Class frmMain
             TabControl1.TabPages(3).Enabled = True
             TabLoad.OBRIDEX10_Active()
             TabControl1.TabPages(4).Enabled = True
-            TabLoad.OBRIDEX10_Active()
+            TabLoad.OBRIDEX20_Active()
             TabControl1.TabPages(5).Enabled = True
             TabLoad.OBRIDEX30_Active()
 

@@ -365,7 +365,7 @@ Partial Public Class frmMain
     Private Sub cmdSendUpperSMPG20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSendUpperSMPG20.Click
         Dim PosInString As Integer
         If Val(txtSendUpperSMPG20.Text) < 154 Then
-            MsgBox("Waring: The Upper Speed upper limit is 154", MsgBoxStyle.Exclamation)
+            MsgBox("Waring: The Upper Speed lower limit is 154", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         If Val(txtSendUpperSMPG20.Text) > 50000 Then
@@ -375,7 +375,7 @@ Partial Public Class frmMain
         If Connected = False Then
             ' The match is exact, case included, so this string has to stay identical to the
             ' button's Text for the message to show.
-            If sender.ToString = "System.Windows.Forms.Button, Text: Send &upper Analog Speed" Then Call NotConnectedMessage()
+            If sender.ToString = "System.Windows.Forms.Button, Text: Send &Upper Analog Speed" Then Call NotConnectedMessage()
             Exit Sub
         End If
         ' Upper is compared only with Lower, not with Base or Max.
