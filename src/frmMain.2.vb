@@ -397,6 +397,238 @@ Partial Public Class frmMain
 
     Public Sub cmdVerifyParametersSMPG20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersSMPG20.Click
 
+        Dim ReturnStr As String
+        Dim PauseTime As Single
+
+        If (Communications.Connected = False) Then
+            Communications.NotConnectedMessage()
+            Exit Sub
+        End If
+
+        FromVerify = True
+
+        '*** Disable buttons.
+        cmdVerifyParametersSMPG20.Enabled = False
+        cmdGoSMPG20.Enabled = False
+        MouseHourglass()
+
+        '*** Reset labels
+        lblProfileSMPG20.Text = "Speed Profile: " & Communications.Profile
+        lblVerifyAccelSMPG20.Text = "Acceleration: "
+        lblVerifyBaeSMPG20.Text = "Base Speed: "
+        lblVerifyMaxSMPG20.Text = "Max Speed: "
+        lblVerifyLowerSMPG20.Text = "Lower Analog Speed: "
+        lblUpperInfoSMPG20.Text = "Upper Analog Speed: "
+        lblVerifyAnalogSpeedSMPG20.Text = "Analog Speed: "
+        lblVerifyCurrentSMPG20.Text = "Reduced Current: "
+        lblVerifyMicrostepSMPG20.Text = "Microstep Resolution: "
+        lblVerifyRampSMPG20.Text = "Ramp Down: "
+        lblErrorSMPG20.Text = "Error Code: "
+
+
+        ' Stale bytes are drained so that they are not read as the reply to the first query.
+        If Communications.BufferHasData() = True Then
+            Communications.ReceiveAscii()
+        End If
+
+
+        '*** ACCEL *******************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VAn
+        '*** Response  = Accel
+
+        SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyAccelSMPG20.Text = "Acceleration: " & ReturnStr
+
+        '*** BASE ********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VBn
+        '*** Response  = Base
+
+        SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyBaeSMPG20.Text = "Base Speed: " & ReturnStr
+
+        '*** MAX *********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VMn
+        '*** Response  = Max
+
+        SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyMaxSMPG20.Text = "Max Speed: " & ReturnStr
+
+        '*** LOWER ANALOG SPEED ******************************************
+
+        '*** Send the command.
+        '*** Command   = @01VLn
+        '*** Response  = LowerAnalogSpeed
+
+        SerialPort1.Write("@" & Communications.Axis & "VL" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyLowerSMPG20.Text = "Lower Analog Speed: " & ReturnStr
+
+        '*** UPPER ANALOG SPEED ******************************************
+
+        '*** Send the command.
+        '*** Command   = @01VUn
+        '*** Response  = UpperAnalogSpeed
+
+        SerialPort1.Write("@" & Communications.Axis & "VU" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblUpperInfoSMPG20.Text = "Upper Analog Speed: " & ReturnStr
+
+        '*** ANALOG SPEED ************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VE
+        '*** Response  = 1 = On
+        '***           = 0 = Off
+
+        SerialPort1.Write("@" & Communications.Axis & "VE")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "ON"
+            optAnalogOnSMPG20.Checked = True
+        Else
+            ReturnStr = "OFF"
+            optAnalogOffSMPG20.Checked = True
+        End If
+        lblVerifyAnalogSpeedSMPG20.Text = "Analog Speed: " & ReturnStr
+
+        '*** REDUCED CURRENT *********************************************
+
+        '*** Send the command.
+        '*** Command   = @01VC
+        '*** Response  = 1 = On
+        '***           = 0 = Off
+
+        SerialPort1.Write("@" & Communications.Axis & "VC")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "ON"
+            optRCYesSMPG20.Checked = True
+        Else
+            ReturnStr = "OFF"
+            optRCNoSMPG20.Checked = True
+        End If
+        lblVerifyCurrentSMPG20.Text = "Reduced Current: " & ReturnStr
+
+        '*** MICROSTEP ***************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VR
+        '*** Response  = 1, 2, 4 or 8
+
+        SerialPort1.Write("@" & Communications.Axis & "VR")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            optRes1SMPG20.Checked = True
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
+            optRes2SMPG20.Checked = True
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "4") Then
+            optRes4SMPG20.Checked = True
+        Else
+            optRes8SMPG20.Checked = True
+        End If
+
+        lblVerifyMicrostepSMPG20.Text = "Microstep Resolution: " & ReturnStr
+
+        '*** RAMP DOWN ***************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VD
+        '*** Response  = 1 = Yes
+        '***           = 0 = No
+
+        SerialPort1.Write("@" & Communications.Axis & "VD")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "YES"
+        Else
+            ReturnStr = "NO"
+        End If
+        lblVerifyRampSMPG20.Text = "Ramp Down: " & ReturnStr
+
+        '*** COMMAND *****************************************************
+
+        '*** Send the command.
+        '*** Command   = @01!
+        '*** Response  = Error Code
+
+        SerialPort1.Write("@" & Communications.Axis & "!")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblErrorSMPG20.Text = "Error Code: " & ReturnStr
+
+        '*** Enable Buttons/Reset MousePointer/Clear Flag
+        cmdVerifyParametersSMPG20.Enabled = True
+        cmdGoSMPG20.Enabled = True
+        FromVerify = False
+        MouseNormal()
     End Sub 'Verify Parameters - SMPG 200
 
 #End Region
@@ -407,6 +639,177 @@ Partial Public Class frmMain
 
     Public Sub cmdVerifyParametersSMPG30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersSMPG30.Click
 
+        Dim ReturnStr As String
+        Dim PauseTime As Single
+
+        If (Communications.Connected = False) Then
+            Communications.NotConnectedMessage()
+            Exit Sub
+        End If
+
+        FromVerify = True
+
+        '*** Disable buttons.
+        cmdVerifyParametersSMPG30.Enabled = False
+        cmdGoSMPG30.Enabled = False
+        MouseHourglass()
+
+        '*** Reset labels
+        lblProfileSMPG30.Text = "Speed Profile: " & Communications.Profile
+        lblVerifyAccelSMPG30.Text = "Acceleration: "
+        lblVerifyBaseSMPG30.Text = "Base Speed: "
+        lblVerifyMaxSMPG30.Text = "Max Speed: "
+        lblVerifyDirectionSMPG30.Text = "Direction: "
+        lblVerifyCurrentSMPG30.Text = "Reduced Current: "
+        lblVerifyRampSMPG30.Text = "Ramp Down: "
+        lblErrorSMPG30.Text = "Error Code: "
+
+
+        ' Stale bytes are drained so that they are not read as the reply to the first query.
+        If Communications.BufferHasData() = True Then
+            Communications.ReceiveAscii()
+        End If
+
+
+        '*** ACCEL *******************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VAn
+        '*** Response  = Accel
+
+        SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyAccelSMPG30.Text = "Acceleration: " & ReturnStr
+
+        '*** BASE ********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VBn
+        '*** Response  = Base
+
+        SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyBaseSMPG30.Text = "Base Speed: " & ReturnStr
+
+        '*** MAX *********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VMn
+        '*** Response  = Max
+
+        SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyMaxSMPG30.Text = "Max Speed: " & ReturnStr
+
+        '*** DIRECTION ***************************************************
+
+        '*** Send the command.
+        '*** Command   = @01V+
+        '*** Response  = 1 = Cw
+        '***           = 0 = Ccw
+
+        SerialPort1.Write("@" & Communications.Axis & "V+")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "CW"
+            optCWSMPG30.Checked = True
+        Else
+            ReturnStr = "CCW"
+            optCCWSMPG30.Checked = True
+        End If
+        lblVerifyDirectionSMPG30.Text = "Direction: " & ReturnStr
+
+        '*** REDUCED CURRENT *********************************************
+
+        '*** Send the command.
+        '*** Command   = @01VC
+        '*** Response  = 1 = On
+        '***           = 0 = Off
+
+        SerialPort1.Write("@" & Communications.Axis & "VC")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "ON"
+            optRCYesSMPG30.Checked = True
+        Else
+            ReturnStr = "OFF"
+            optRCNoSMPG30.Checked = True
+        End If
+        lblVerifyCurrentSMPG30.Text = "Reduced Current: " & ReturnStr
+
+        '*** RAMP DOWN ***************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VD
+        '*** Response  = 1 = Yes
+        '***           = 0 = No
+
+        SerialPort1.Write("@" & Communications.Axis & "VD")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "YES"
+        Else
+            ReturnStr = "NO"
+        End If
+        lblVerifyRampSMPG30.Text = "Ramp Down: " & ReturnStr
+
+        '*** COMMAND *****************************************************
+
+        '*** Send the command.
+        '*** Command   = @01!
+        '*** Response  = Error Code
+
+        SerialPort1.Write("@" & Communications.Axis & "!")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblErrorSMPG30.Text = "Error Code: " & ReturnStr
+
+        '*** Enable Buttons/Reset MousePointer/Clear Flag
+        cmdVerifyParametersSMPG30.Enabled = True
+        cmdGoSMPG30.Enabled = True
+        FromVerify = False
+        MouseNormal()
     End Sub 'Verify Parameters - SMPG 300
 
 #End Region
@@ -417,6 +820,198 @@ Partial Public Class frmMain
 
     Public Sub cmdVerifyParametersOBRIDEX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersOBRIDEX10.Click
 
+        Dim ReturnStr As String
+        Dim PauseTime As Single
+
+        If (Communications.Connected = False) Then
+            Communications.NotConnectedMessage()
+            Exit Sub
+        End If
+
+        FromVerify = True
+
+        '*** Disable buttons.
+        cmdVerifyParametersOBRIDEX10.Enabled = False
+        cmdGoOBRIDEX10.Enabled = False
+        MouseHourglass()
+
+        '*** Reset labels
+        lblProfileOBRIDEX10.Text = "Motion Profile: " & Communications.Profile
+        lblVerifyAccelOBRIDEX10.Text = "Acceleration: "
+        lblVerifyBaseOBRIDEX10.Text = "Base Speed: "
+        lblVerifyMaxOBRIDEX10.Text = "Max Speed: "
+        lblVerifyIndexOBRIDEX10.Text = "Index Number: "
+        lblVerifyDirectionOBRIDEX10.Text = "Direction: "
+        lblVerifyCurrentOBRIDEX10.Text = "Reduced Current: "
+        lblVerifyMicrostepOBRIDEX10.Text = "Microstep Resolution: "
+        lblErrorOBRIDEX10.Text = "Error Code: "
+
+
+        ' Stale bytes are drained so that they are not read as the reply to the first query.
+        If Communications.BufferHasData() = True Then
+            Communications.ReceiveAscii()
+        End If
+
+
+        '*** ACCEL *******************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VAn
+        '*** Response  = Accel
+
+        SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyAccelOBRIDEX10.Text = "Acceleration: " & ReturnStr
+
+        '*** BASE ********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VBn
+        '*** Response  = Base
+
+        SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyBaseOBRIDEX10.Text = "Base Speed: " & ReturnStr
+
+        '*** MAX *********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VMn
+        '*** Response  = Max
+
+        SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyMaxOBRIDEX10.Text = "Max Speed: " & ReturnStr
+
+        '*** INDEX NUMBER ************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VNn
+        '*** Response  = IndexNumber
+
+        SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyIndexOBRIDEX10.Text = "Index Number: " & ReturnStr
+
+        '*** DIRECTION ***************************************************
+
+        '*** Send the command.
+        '*** Command   = @01V+
+        '*** Response  = 1 = Cw
+        '***           = 0 = Ccw
+
+        SerialPort1.Write("@" & Communications.Axis & "V+")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "CW"
+            optCWSMSI10.Checked = True
+        Else
+            ReturnStr = "CCW"
+            optCCWSMSI10.Checked = True
+        End If
+        lblVerifyDirectionOBRIDEX10.Text = "Direction: " & ReturnStr
+
+        '*** REDUCED CURRENT *********************************************
+
+        '*** Send the command.
+        '*** Command   = @01VC
+        '*** Response  = 1 = On
+        '***           = 0 = Off
+
+        SerialPort1.Write("@" & Communications.Axis & "VC")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "ON"
+            optRCYesOBRIDEX10.Checked = True
+        Else
+            ReturnStr = "OFF"
+            optRCNoOBRIDEX10.Checked = True
+        End If
+        lblVerifyCurrentOBRIDEX10.Text = "Reduced Current: " & ReturnStr
+
+        '*** MICROSTEP ***************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VR
+        '*** Response  = 1, 2, 4 or 8
+
+        SerialPort1.Write("@" & Communications.Axis & "VR")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            optRes1OBRIDEX10.Checked = True
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
+            optRes2OBRIDEX10.Checked = True
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "4") Then
+            optRes4OBRIDEX10.Checked = True
+        Else
+            optRes8OBRIDEX10.Checked = True
+        End If
+
+        lblVerifyMicrostepOBRIDEX10.Text = "Microstep Resolution: " & ReturnStr
+
+        '*** COMMAND *****************************************************
+
+        '*** Send the command.
+        '*** Command   = @01!
+        '*** Response  = Error Code
+
+        SerialPort1.Write("@" & Communications.Axis & "!")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblErrorOBRIDEX10.Text = "Error Code: " & ReturnStr
+
+        '*** Enable Buttons/Reset MousePointer/Clear Flag
+        cmdVerifyParametersOBRIDEX10.Enabled = True
+        cmdGoOBRIDEX10.Enabled = True
+        FromVerify = False
+        MouseNormal()
     End Sub 'Verify Parameters - OBRIDEX 100
 
 #End Region
@@ -426,6 +1021,188 @@ Partial Public Class frmMain
 
     Public Sub cmdVerifyParametersOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersOBRIDEX20.Click
 
+        Dim ReturnStr As String
+        Dim PauseTime As Single
+
+        If (Communications.Connected = False) Then
+            Communications.NotConnectedMessage()
+            Exit Sub
+        End If
+
+        FromVerify = True
+
+        '*** Disable buttons.
+        cmdVerifyParametersOBRIDEX20.Enabled = False
+        cmdGoOBRIDEX20.Enabled = False
+        MouseHourglass()
+
+        '*** Reset labels
+        lblProfileOBRIDEX20.Text = "Motion Profile: " & Communications.Profile
+        lblVerifyAccelOBRIDEX20.Text = "Acceleration: "
+        lblVerifyBaseOBRIDEX20.Text = "Base Speed: "
+        lblVerifyMaxOBRIDEX20.Text = "Max Speed: "
+        lblVerifyIndexOBRIDEX20.Text = "Index Number: "
+        lblVerifyCompleteOBRIDEX20.Text = "Complete Time: "
+        lblVerifyDirectionOBRIDEX20.Text = "Direction: "
+        lblVerifyCurrentOBRIDEX20.Text = "Reduced Current: "
+        lblErrorOBRIDEX20.Text = "Error Code: "
+
+
+        ' Stale bytes are drained so that they are not read as the reply to the first query.
+        If Communications.BufferHasData() = True Then
+            Communications.ReceiveAscii()
+        End If
+
+
+        '*** ACCEL *******************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VAn
+        '*** Response  = Accel
+
+        SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyAccelOBRIDEX20.Text = "Acceleration: " & ReturnStr
+
+        '*** BASE ********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VBn
+        '*** Response  = Base
+
+        SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyBaseOBRIDEX20.Text = "Base Speed: " & ReturnStr
+
+        '*** MAX *********************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VMn
+        '*** Response  = Max
+
+        SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyMaxOBRIDEX20.Text = "Max Speed: " & ReturnStr
+
+        '*** INDEX NUMBER ************************************************
+
+        '*** Send the command.
+        '*** Command   = @01VNn
+        '*** Response  = IndexNumber
+
+        SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyIndexOBRIDEX20.Text = "Index Number: " & ReturnStr
+
+        '*** COMPLETE TIME ***********************************************
+
+        '*** Send the command.
+        '*** Command   = @01VTn
+        '*** Response  = CompleteTime
+
+        SerialPort1.Write("@" & Communications.Axis & "VT" & Communications.Profile)
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblVerifyCompleteOBRIDEX20.Text = "Complete Time: " & ReturnStr
+
+        '*** DIRECTION ***************************************************
+
+        '*** Send the command.
+        '*** Command   = @01V+
+        '*** Response  = 1 = Cw
+        '***           = 0 = Ccw
+
+        SerialPort1.Write("@" & Communications.Axis & "V+")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "CW"
+            optCWSMSI20.Checked = True
+        Else
+            ReturnStr = "CCW"
+            optCCWSMSI20.Checked = True
+        End If
+        lblVerifyDirectionOBRIDEX20.Text = "Direction: " & ReturnStr
+
+        '*** REDUCED CURRENT *********************************************
+
+        '*** Send the command.
+        '*** Command   = @01VC
+        '*** Response  = 1 = On
+        '***           = 0 = Off
+
+        SerialPort1.Write("@" & Communications.Axis & "VC")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+            ReturnStr = "ON"
+            optRCYesOBRIDEX20.Checked = True
+        Else
+            ReturnStr = "OFF"
+            optRCNoOBRIDEX20.Checked = True
+        End If
+        lblVerifyCurrentOBRIDEX20.Text = "Reduced Current: " & ReturnStr
+
+        '*** COMMAND *****************************************************
+
+        '*** Send the command.
+        '*** Command   = @01!
+        '*** Response  = Error Code
+
+        SerialPort1.Write("@" & Communications.Axis & "!")
+        SerialPort1.Write(Chr(13))
+
+        PauseTime = 0.05
+        Communications.Pause(PauseTime)
+        ReturnStr = Communications.ReceiveAscii()
+        ReturnStr = ReturnStr.Trim
+
+        lblErrorOBRIDEX20.Text = "Error Code: " & ReturnStr
+
+        '*** Enable Buttons/Reset MousePointer/Clear Flag
+        cmdVerifyParametersOBRIDEX20.Enabled = True
+        cmdGoOBRIDEX20.Enabled = True
+        FromVerify = False
+        MouseNormal()
     End Sub 'Verify Parameters - OBRIDEX 200
 
 #End Region

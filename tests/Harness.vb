@@ -169,7 +169,7 @@ Public Module Harness
         Ui(Sub() GetType(Control).GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {e}))
     End Sub
 
-    ''' <summary>Sends frames to the unit through the program's own port, as the program does.</summary>
+    ''' <summary>Sets the unit's values through the program's own port, as the program does, then clears.</summary>
     Public Sub SendToUnit(ParamArray ByVal Commands() As String)
         Ui(Sub()
                For Each Command As String In Commands
@@ -177,6 +177,7 @@ Public Module Harness
                Next
                App.Communications.Pause(0.2)
            End Sub)
+        Clear()
     End Sub
 
 End Module
