@@ -345,4 +345,345 @@ Partial Public Class frmMain
 
 #End Region
 
+#Region "OBRIDEX 200"
+
+    Private Sub cmdSendAccelOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendAccelOBRIDEX20.Click
+        If Val(TextBox18.Text) < 100 Then
+            MsgBox("Waring: The Accel lower limit is 100", vbExclamation)
+            Exit Sub
+        End If
+        If Val(TextBox18.Text) > 9999999 Then
+            MsgBox("Waring: The Accel upper limit is 9,999,999", vbExclamation)
+            Exit Sub
+        End If
+        If Not Connected Then
+            If sender.ToString = "System.Windows.Forms.Button, Text: Send &Accel/Decel" Then
+                NotConnectedMessage()
+            End If
+            Exit Sub
+        End If
+        SerialPort1.Write("@" & Axis & "A" & Profile & "_")
+        Dim I As Integer
+        For I = 1 To Len(TextBox18.Text)
+            SerialPort1.Write(Mid(TextBox18.Text, I, 1))
+        Next
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(cmdSendAccelOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub cmdSendBaseOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendBaseOBRIDEX20.Click
+        If Val(txtSendBaseOBRIDEX20.Text) < 1 Then
+            MsgBox("Waring: The Base Speed lower limit is 1", vbExclamation)
+            Exit Sub
+        End If
+        If Val(txtSendBaseOBRIDEX20.Text) > 5000 Then
+            MsgBox("Waring: The Base Speed upper limit is 5,000", vbExclamation)
+            Exit Sub
+        End If
+        If Not Connected Then
+            If sender.ToString = "System.Windows.Forms.Button, Text: Send &Base Speed" Then
+                NotConnectedMessage()
+            End If
+            Exit Sub
+        End If
+        If Val(txtSendBaseOBRIDEX20.Text) > Val(txtSendMaxOBRIDEX20.Text) Then
+            MsgBox("Waring: The Base Speed value must be lower than the Max Speed value", vbExclamation)
+            Exit Sub
+        End If
+        SerialPort1.Write("@" & Axis & "B" & Profile & "_")
+        Dim I As Integer
+        For I = 1 To Len(txtSendBaseOBRIDEX20.Text)
+            SerialPort1.Write(Mid(txtSendBaseOBRIDEX20.Text, I, 1))
+        Next
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(cmdSendBaseOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub cmdSendMaxOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendMaxOBRIDEX20.Click
+        If Val(txtSendMaxOBRIDEX20.Text) < 1 Then
+            MsgBox("Waring: The Max Speed lower limit is 1", vbExclamation)
+            Exit Sub
+        End If
+        If Val(txtSendMaxOBRIDEX20.Text) > 50000 Then
+            MsgBox("Waring: The Max Speed upper limit is 50,000", vbExclamation)
+            Exit Sub
+        End If
+        If Not Connected Then
+            If sender.ToString = "System.Windows.Forms.Button, Text: Send &Max Speed" Then
+                NotConnectedMessage()
+            End If
+            Exit Sub
+        End If
+        If Val(txtSendMaxOBRIDEX20.Text) < Val(txtSendBaseOBRIDEX20.Text) Then
+            MsgBox("Waring: The Max Speed value must be higher than the Base Speed value", vbExclamation)
+            Exit Sub
+        End If
+        SerialPort1.Write("@" & Axis & "M" & Profile & "_")
+        Dim I As Integer
+        For I = 1 To Len(txtSendMaxOBRIDEX20.Text)
+            SerialPort1.Write(Mid(txtSendMaxOBRIDEX20.Text, I, 1))
+        Next
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(cmdSendMaxOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub cmdSendIndexOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendIndexOBRIDEX20.Click
+        If Val(txtSendIndexOBRIDEX20.Text) < 0 Then
+            MsgBox("Waring: The Index Number lower limit is 0", vbExclamation)
+            Exit Sub
+        End If
+        If Val(txtSendIndexOBRIDEX20.Text) > 8388607 Then
+            MsgBox("Waring: The Index Number upper limit is 8,388,607", vbExclamation)
+            Exit Sub
+        End If
+        If Not Connected Then
+            If sender.ToString = "System.Windows.Forms.Button, Text: Send &Index Number" Then
+                NotConnectedMessage()
+            End If
+            Exit Sub
+        End If
+        SerialPort1.Write("@" & Axis & "N" & Profile & "_")
+        Dim I As Integer
+        For I = 1 To Len(txtSendIndexOBRIDEX20.Text)
+            SerialPort1.Write(Mid(txtSendIndexOBRIDEX20.Text, I, 1))
+        Next
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(cmdSendIndexOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub cmdSendCompleteOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendCompleteOBRIDEX20.Click
+        If Val(txtSendCompleteOBRIDEX20.Text) < 1 Then
+            MsgBox("Waring: The Complete Number lower limit is 1", vbExclamation)
+            Exit Sub
+        End If
+        If Val(txtSendCompleteOBRIDEX20.Text) > 1000 Then
+            MsgBox("Waring: The Complete Number upper limit is 1,000", vbExclamation)
+            Exit Sub
+        End If
+        If Not Connected Then
+            If sender.ToString = "System.Windows.Forms.Button, Text: Send &Complete Time" Then
+                NotConnectedMessage()
+            End If
+            Exit Sub
+        End If
+        SerialPort1.Write("@" & Axis & "T" & Profile & "_")
+        Dim I As Integer
+        For I = 1 To Len(txtSendCompleteOBRIDEX20.Text)
+            SerialPort1.Write(Mid(txtSendCompleteOBRIDEX20.Text, I, 1))
+        Next
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(cmdSendCompleteOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub TextBox18_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox18.KeyUp
+        Dim P As Integer
+        Dim Y As Integer
+        Dim Valid As Boolean
+        For P = 1 To Len(TextBox18.Text)
+            Valid = False
+            For Y = 0 To 9
+                If Mid(TextBox18.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+                    Valid = True
+                    Exit For
+                End If
+            Next
+            If Valid = False Then
+                TextBox18.Text = ""
+            End If
+        Next
+    End Sub
+
+    Private Sub TextBox18_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox18.Leave
+        cmdSendAccelOBRIDEX20_Click(TextBox18, New System.EventArgs)
+    End Sub
+
+    Private Sub txtSendBaseOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseOBRIDEX20.KeyUp
+        Dim P As Integer
+        Dim Y As Integer
+        Dim Valid As Boolean
+        For P = 1 To Len(txtSendBaseOBRIDEX20.Text)
+            Valid = False
+            For Y = 0 To 9
+                If Mid(txtSendBaseOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+                    Valid = True
+                    Exit For
+                End If
+            Next
+            If Valid = False Then
+                txtSendBaseOBRIDEX20.Text = ""
+            End If
+        Next
+    End Sub
+
+    Private Sub txtSendBaseOBRIDEX20_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendBaseOBRIDEX20.Leave
+        cmdSendBaseOBRIDEX20_Click(txtSendBaseOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub txtSendMaxOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxOBRIDEX20.KeyUp
+        Dim P As Integer
+        Dim Y As Integer
+        Dim Valid As Boolean
+        For P = 1 To Len(txtSendMaxOBRIDEX20.Text)
+            Valid = False
+            For Y = 0 To 9
+                If Mid(txtSendMaxOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+                    Valid = True
+                    Exit For
+                End If
+            Next
+            If Valid = False Then
+                txtSendMaxOBRIDEX20.Text = ""
+            End If
+        Next
+    End Sub
+
+    Private Sub txtSendMaxOBRIDEX20_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendMaxOBRIDEX20.Leave
+        cmdSendMaxOBRIDEX20_Click(txtSendMaxOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub txtSendIndexOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendIndexOBRIDEX20.KeyUp
+        Dim P As Integer
+        Dim Y As Integer
+        Dim Valid As Boolean
+        For P = 1 To Len(txtSendIndexOBRIDEX20.Text)
+            Valid = False
+            For Y = 0 To 9
+                If Mid(txtSendIndexOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+                    Valid = True
+                    Exit For
+                End If
+            Next
+            If Valid = False Then
+                txtSendIndexOBRIDEX20.Text = ""
+            End If
+        Next
+    End Sub
+
+    Private Sub txtSendIndexOBRIDEX20_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendIndexOBRIDEX20.Leave
+        cmdSendIndexOBRIDEX20_Click(txtSendIndexOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub txtSendCompleteOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendCompleteOBRIDEX20.KeyUp
+        Dim P As Integer
+        Dim Y As Integer
+        Dim Valid As Boolean
+        For P = 1 To Len(txtSendCompleteOBRIDEX20.Text)
+            Valid = False
+            For Y = 0 To 9
+                If Mid(txtSendCompleteOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+                    Valid = True
+                    Exit For
+                End If
+            Next
+            If Valid = False Then
+                txtSendCompleteOBRIDEX20.Text = ""
+            End If
+        Next
+    End Sub
+
+    Private Sub txtSendCompleteOBRIDEX20_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendCompleteOBRIDEX20.Leave
+        cmdSendCompleteOBRIDEX20_Click(txtSendCompleteOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub cmdGoOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGoOBRIDEX20.Click
+        If Not Connected Then
+            NotConnectedMessage()
+            Exit Sub
+        End If
+        SerialPort1.Write("@" & Axis & "G" & Profile)
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+    End Sub
+
+    Private Sub cmdStopSoftOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopSoftOBRIDEX20.Click
+        Dim WinOpen As Boolean
+        If Not SerialPort1.IsOpen Then
+            WinOpen = False
+            SerialPort1.BaudRate = 38400
+            SerialPort1.Parity = Parity.None
+            SerialPort1.DataBits = 8
+            SerialPort1.StopBits = StopBits.One
+            SerialPort1.PortName = Comport
+            SerialPort1.Open()
+        Else
+            WinOpen = True
+        End If
+        SerialPort1.Write("@" & Axis & "S")
+        SerialPort1.Write(vbCr)
+        If Not WinOpen Then SerialPort1.Close()
+    End Sub
+
+    Private Sub cmdStopAllOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopAllOBRIDEX20.Click
+        Dim WinOpen As Boolean
+        If Not SerialPort1.IsOpen Then
+            WinOpen = False
+            SerialPort1.BaudRate = 38400
+            SerialPort1.Parity = Parity.None
+            SerialPort1.DataBits = 8
+            SerialPort1.StopBits = StopBits.One
+            SerialPort1.PortName = Comport
+            SerialPort1.Open()
+        Else
+            WinOpen = True
+        End If
+        SerialPort1.Write("@" & Axis & "H")
+        SerialPort1.Write(vbCr)
+        If Not WinOpen Then SerialPort1.Close()
+    End Sub
+
+    Private Sub optCWSMSI20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optCWSMSI20.Click
+        If Not Connected Then
+            NotConnectedMessage()
+            Exit Sub
+        End If
+        If FromVerify = True Then Exit Sub
+        SerialPort1.Write("@" & Axis & "+")
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(optCWSMSI20, New System.EventArgs)
+    End Sub
+
+    Private Sub optCCWSMSI20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optCCWSMSI20.Click
+        If Not Connected Then
+            NotConnectedMessage()
+            Exit Sub
+        End If
+        If FromVerify = True Then Exit Sub
+        SerialPort1.Write("@" & Axis & "-")
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(optCCWSMSI20, New System.EventArgs)
+    End Sub
+
+    Private Sub optRCYesOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optRCYesOBRIDEX20.Click
+        If Not Connected Then
+            NotConnectedMessage()
+            Exit Sub
+        End If
+        If FromVerify = True Then Exit Sub
+        SerialPort1.Write("@" & Axis & "C1")
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(optRCYesOBRIDEX20, New System.EventArgs)
+    End Sub
+
+    Private Sub optRCNoOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optRCNoOBRIDEX20.Click
+        If Not Connected Then
+            NotConnectedMessage()
+            Exit Sub
+        End If
+        If FromVerify = True Then Exit Sub
+        SerialPort1.Write("@" & Axis & "C0")
+        SerialPort1.Write(vbCr)
+        Pause(0.5)
+        cmdVerifyParametersOBRIDEX20_Click(optRCNoOBRIDEX20, New System.EventArgs)
+    End Sub
+
+#End Region
+
 End Class
