@@ -61,7 +61,7 @@ Public Module Harness
 
     ''' <summary>Runs an action on the program's UI thread and waits for it.</summary>
     Public Sub Ui(ByVal Action As Action)
-        Form.Invoke(Action)
+        If Form.InvokeRequired Then Form.Invoke(Action) Else Action()
     End Sub
 
     Public Function Ui(Of T)(ByVal Getter As Func(Of T)) As T
@@ -167,6 +167,40 @@ Public Module Harness
     ''' <summary>Raises a control's event as the user's key or focus change would.</summary>
     Public Sub Raise(ByVal Target As Control, ByVal Handler As String, ByVal e As EventArgs)
         Ui(Sub() GetType(Control).GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {e}))
+    End Sub
+
+    ''' <summary>Runs each step on the UI thread; returns the first frame that the unit received from each.</summary>
+    Public Function FirstFrames(ParamArray ByVal Steps() As Action) As String()
+        Dim Firsts As New List(Of String)
+        For Each Stepped As Action In Steps
+            Clear()
+            Ui(Stepped)
+            Firsts.Add(Received().FirstOrDefault())
+        Next
+        Return Firsts.ToArray()
+    End Function
+
+    Public Function Texts(ParamArray ByVal Controls() As Control) As String()
+        Return Ui(Function() Controls.Select(Function(c) c.Text).ToArray())
+    End Function
+
+    ''' <summary>Types into a box: the KeyUp digit filter runs; returns what the box then holds.</summary>
+    Public Function Typed(ByVal Box As TextBox, ByVal Text As String) As String
+        Ui(Sub() Box.Text = Text)
+        Raise(Box, "OnKeyUp", New KeyEventArgs(Keys.D0))
+        Return Ui(Function() Box.Text)
+    End Function
+
+    ''' <summary>Sets a box's text and leaves the box.</summary>
+    Public Sub Leave(ByVal Box As TextBox, ByVal Text As String)
+        Box.Text = Text
+        Raise(Box, "OnLeave", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Sets a box's text and clicks its button.</summary>
+    Public Sub Send(ByVal Box As TextBox, ByVal Text As String, ByVal Button As Button)
+        Box.Text = Text
+        Button.PerformClick()
     End Sub
 
     ''' <summary>Sets the unit's values through the program's own port, as the program does, then clears.</summary>
