@@ -55,7 +55,7 @@ Public Module Harness
 
     Public Sub StopProgram()
         If UiThread Is Nothing OrElse Not UiThread.IsAlive Then Return
-        Ui(Sub() Form.Close())
+        If Not Form.IsDisposed Then Ui(Sub() Form.Close())
         UiThread.Join(10000)
     End Sub
 
@@ -120,7 +120,7 @@ Public Module Harness
     ''' </summary>
     Public Sub ConnectOn(ByVal Page As Integer, Optional ByVal Kind As String = "")
         StartUnit("0", Kind)
-        If UiThread Is Nothing OrElse Not UiThread.IsAlive Then
+        If UiThread Is Nothing OrElse Not UiThread.IsAlive OrElse Form.IsDisposed Then
             WriteSettings("0", ProgramPort)
             StartProgram()
         End If
