@@ -1,72 +1,54 @@
-Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>The MBC25SI1 page (OBRIDEX10).</summary>
 Public Class Obridex10Tests
 
     <Fact>
-    Public Sub EachSendButtonStoresItsValueInTheUnit()
+    Public Sub EachValueIsSentByItsButtonAndByLeavingItsBox()
         ConnectOn(3)
         Ui(Sub() Form.optProfile2OBRIDEX10.PerformClick())
-        Dim Sends As New List(Of String)
-        For Each Job In {(Form.txtSendAccelOBRIDEX10, Form.cmdSendAccelOBRIDEX10, "A", "2500"), (Form.txtSendBaseOBRIDEX10, Form.cmdSendBaseOBRIDEX10, "B", "400"),
-                         (Form.txtSendMaxOBRIDEX10, Form.cmdSendMaxOBRIDEX10, "M", "6000"), (Form.txtSendIndexOBRIDEX10, Form.cmdSendIndexOBRIDEX10, "N", "8388607")}
-            Clear()
-            Ui(Sub()
-                   Job.Item1.Text = Job.Item4
-                   Job.Item2.PerformClick()
-               End Sub)
-            Assert.Equal("@0" & Job.Item3 & "2_" & Job.Item4, Received()(0))
-        Next
-        Assert.Equal({"Acceleration: 2500", "Base Speed: 400", "Max Speed: 6000", "Index Number: 8388607"},
-                     Ui(Function() {Form.lblVerifyAccelOBRIDEX10.Text, Form.lblVerifyBaseOBRIDEX10.Text, Form.lblVerifyMaxOBRIDEX10.Text, Form.lblVerifyIndexOBRIDEX10.Text}))
+        Assert.Equal({"@0A2_2500", "@0M2_6000", "@0B2_400", "@0N2_8388607", "@0A2_100", "@0B2_5000", "@0M2_6000", "@0N2_0"},
+                     FirstFrames(Sub() Send(Form.txtSendAccelOBRIDEX10, "2500", Form.cmdSendAccelOBRIDEX10), Sub() Send(Form.txtSendMaxOBRIDEX10, "6000", Form.cmdSendMaxOBRIDEX10),
+                                 Sub() Send(Form.txtSendBaseOBRIDEX10, "400", Form.cmdSendBaseOBRIDEX10), Sub() Send(Form.txtSendIndexOBRIDEX10, "8388607", Form.cmdSendIndexOBRIDEX10),
+                                 Sub() Leave(Form.txtSendAccelOBRIDEX10, "100"), Sub() Leave(Form.txtSendBaseOBRIDEX10, "5000"), Sub() Leave(Form.txtSendMaxOBRIDEX10, "6000"),
+                                 Sub() Leave(Form.txtSendIndexOBRIDEX10, "0")))
+        Assert.Equal({"Acceleration: 100", "Base Speed: 5000", "Max Speed: 6000", "Index Number: 0"},
+                     Texts(Form.lblVerifyAccelOBRIDEX10, Form.lblVerifyBaseOBRIDEX10, Form.lblVerifyMaxOBRIDEX10, Form.lblVerifyIndexOBRIDEX10))
         Assert.Empty(Shown())
     End Sub
 
     <Fact>
-    Public Sub EachBoxKeepsOnlyDigitsAndSendsOnLeave()
+    Public Sub EachBoxKeepsOnlyDigits()
         ConnectOn(3)
-        For Each Job In {(Form.txtSendAccelOBRIDEX10, "A", "3000"), (Form.txtSendBaseOBRIDEX10, "B", "300"), (Form.txtSendMaxOBRIDEX10, "M", "3000"), (Form.txtSendIndexOBRIDEX10, "N", "30")}
-            Ui(Sub() Job.Item1.Text = "3a0")
-            Raise(Job.Item1, "OnKeyUp", New KeyEventArgs(Keys.A))
-            Assert.Equal("", Ui(Function() Job.Item1.Text))
-            Clear()
-            Ui(Sub() Job.Item1.Text = Job.Item3)
-            Raise(Job.Item1, "OnLeave", EventArgs.Empty)
-            Assert.Equal("@0" & Job.Item2 & "1_" & Job.Item3, Received()(0))
-        Next
-        Assert.Equal("Index Number: 30", Ui(Function() Form.lblVerifyIndexOBRIDEX10.Text))
+        Assert.Equal({"", "", "", "", "30"}, {Typed(Form.txtSendAccelOBRIDEX10, "3a0"), Typed(Form.txtSendBaseOBRIDEX10, "3.0"), Typed(Form.txtSendMaxOBRIDEX10, "-30"),
+                                              Typed(Form.txtSendIndexOBRIDEX10, "3 0"), Typed(Form.txtSendIndexOBRIDEX10, "30")})
     End Sub
 
     <Fact>
     Public Sub AnOutOfRangeValueSendsNothingEvenWhenNotConnected()
         ConnectOn(3)
         Ui(Sub()
-               Form.txtSendAccelOBRIDEX10.Text = "99"
-               Form.cmdSendAccelOBRIDEX10.PerformClick()
-               Form.txtSendIndexOBRIDEX10.Text = "8388608"
-               Form.cmdSendIndexOBRIDEX10.PerformClick()
+               Send(Form.txtSendAccelOBRIDEX10, "99", Form.cmdSendAccelOBRIDEX10)
+               Send(Form.txtSendIndexOBRIDEX10, "8388608", Form.cmdSendIndexOBRIDEX10)
                Form.mnuDisconnect.PerformClick()
-               Form.txtSendMaxOBRIDEX10.Text = "50001"
-               Form.cmdSendMaxOBRIDEX10.PerformClick()
+               Send(Form.txtSendMaxOBRIDEX10, "50001", Form.cmdSendMaxOBRIDEX10)
+               Send(Form.txtSendBaseOBRIDEX10, "0", Form.cmdSendBaseOBRIDEX10)
            End Sub)
         Assert.Empty(Received())
-        Assert.Equal({"Waring: The Accel lower limit is 100", "Waring: The Index Number upper limit is 8,388,607", "Waring: The Max Speed upper limit is 50,000"}, Shown())
+        Assert.Equal({"Waring: The Accel lower limit is 100", "Waring: The Index Number upper limit is 8,388,607", "Waring: The Max Speed upper limit is 50,000", "Waring: The Base Speed lower limit is 1"}, Shown())
     End Sub
 
     <Fact>
     Public Sub BeginMotionAndTheStopsReachTheUnitWithThePortOpenOrClosed()
         ConnectOn(3)
-        Ui(Sub()
-               Form.optProfile4OBRIDEX10.PerformClick()
-               Form.cmdGoOBRIDEX10.PerformClick()
-               Form.cmdStopSoftOBRIDEX10.PerformClick()
-               Form.cmdStopAllOBRIDEX10.PerformClick()
-               Form.mnuDisconnect.PerformClick()
-               Form.cmdStopSoftOBRIDEX10.PerformClick()
-               Form.cmdStopAllOBRIDEX10.PerformClick()
-           End Sub)
-        Assert.Equal({"@0G4", "@0S", "@0H", "@0S", "@0H"}, Received().Where(Function(f) Not f.Contains("V") AndAlso Not f.EndsWith("!")))
+        Ui(Sub() Form.optProfile4OBRIDEX10.PerformClick())
+        Assert.Equal({"@0G4", "@0S", "@0H", "@0S", "@0H"},
+                     FirstFrames(Sub() Form.cmdGoOBRIDEX10.PerformClick(), Sub() Form.cmdStopSoftOBRIDEX10.PerformClick(), Sub() Form.cmdStopAllOBRIDEX10.PerformClick(),
+                                 Sub()
+                                     Form.mnuDisconnect.PerformClick()
+                                     Form.SerialPort1.BaudRate = 300
+                                     Form.cmdStopSoftOBRIDEX10.PerformClick()
+                                 End Sub, Sub() Form.cmdStopAllOBRIDEX10.PerformClick()))
         Assert.False(Ui(Function() Form.SerialPort1.IsOpen))
         Assert.Equal(38400, Ui(Function() Form.SerialPort1.BaudRate))
     End Sub
@@ -74,15 +56,11 @@ Public Class Obridex10Tests
     <Fact>
     Public Sub EachOptionGroupSetsTheUnit()
         ConnectOn(3)
-        For Each Job In {(CType(Form.optCCWSMSI10, RadioButton), "-", Form.lblVerifyDirectionOBRIDEX10, "Direction: CCW"), (Form.optCWSMSI10, "+", Form.lblVerifyDirectionOBRIDEX10, "Direction: CW"),
-                         (Form.optRCYesOBRIDEX10, "C1", Form.lblVerifyCurrentOBRIDEX10, "Reduced Current: ON"), (Form.optRCNoOBRIDEX10, "C0", Form.lblVerifyCurrentOBRIDEX10, "Reduced Current: OFF"),
-                         (Form.optRes2OBRIDEX10, "R2", Form.lblVerifyMicrostepOBRIDEX10, "Microstep Resolution: 2"), (Form.optRes4OBRIDEX10, "R4", Form.lblVerifyMicrostepOBRIDEX10, "Microstep Resolution: 4"),
-                         (Form.optRes8OBRIDEX10, "R8", Form.lblVerifyMicrostepOBRIDEX10, "Microstep Resolution: 8"), (Form.optRes1OBRIDEX10, "R1", Form.lblVerifyMicrostepOBRIDEX10, "Microstep Resolution: 1")}
-            Clear()
-            Ui(Sub() Job.Item1.PerformClick())
-            Assert.Equal("@0" & Job.Item2, Received()(0))
-            Assert.Equal(Job.Item4, Ui(Function() Job.Item3.Text))
-        Next
+        Assert.Equal({"@0-", "@0C1", "@0R2", "@0R4", "@0R8", "@0+", "@0C0", "@0R1"},
+                     FirstFrames(Sub() Form.optCCWSMSI10.PerformClick(), Sub() Form.optRCYesOBRIDEX10.PerformClick(), Sub() Form.optRes2OBRIDEX10.PerformClick(),
+                                 Sub() Form.optRes4OBRIDEX10.PerformClick(), Sub() Form.optRes8OBRIDEX10.PerformClick(),
+                                 Sub() Form.optCWSMSI10.PerformClick(), Sub() Form.optRCNoOBRIDEX10.PerformClick(), Sub() Form.optRes1OBRIDEX10.PerformClick()))
+        Assert.Equal({"Direction: CW", "Reduced Current: OFF", "Microstep Resolution: 1"}, Texts(Form.lblVerifyDirectionOBRIDEX10, Form.lblVerifyCurrentOBRIDEX10, Form.lblVerifyMicrostepOBRIDEX10))
     End Sub
 
 End Class
