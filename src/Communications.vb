@@ -33,7 +33,6 @@ Module Communications
         Dim Page As Integer = frmMain.TabControl1.SelectedIndex
 
         Try
-            If frmMain.SerialPort1.IsOpen = True Then frmMain.SerialPort1.Close()
             Select Case Page
                 Case 0
                     frmMain.SerialPort1.BaudRate = 9600
