@@ -105,6 +105,7 @@ Module Communications
     End Function
 
     Public Function ReceiveAscii() As String
+        If BufferHasData() = False Then Return ""
         Return frmMain.SerialPort1.ReadExisting()
     End Function
 

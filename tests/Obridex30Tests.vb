@@ -16,6 +16,17 @@ Public Class Obridex30Tests
     End Sub
 
     <Fact>
+    Public Sub AVerifyThatNoUnitAnswersEndsWithEmptyValues()
+        ConnectOn(5)
+        Ui(Sub() App.Communications.Axis = "2")
+        Dim Verify As IAsyncResult = Form.BeginInvoke(New Action(Sub() Form.cmdVerifyParametersOBRIDEX30.PerformClick()))
+        Assert.True(Verify.AsyncWaitHandle.WaitOne(10000), "the verify did not end")
+        Assert.Equal({"Acceleration: ", "Base Speed: ", "Max Speed: ", "Index Number: ", "Complete Time: ", "Microstep Resolution: ", "Error Code: "},
+                     Texts(Form.lblVerifyAccelOBRIDEX30, Form.lblVerifyBaseOBRIDEX30, Form.lblVerifyMaxOBRIDEX30, Form.lblVerifyIndexOBRIDEX30, Form.lblVerifyCompleteOBRIDEX30, Form.lblVerifyMicrostepOBRIDEX30, Form.lblErrorOBRIDEX30))
+        Assert.True(Ui(Function() Form.cmdVerifyParametersOBRIDEX30.Enabled AndAlso Form.cmdGoOBRIDEX30.Enabled AndAlso Form.mnuFile.Enabled AndAlso Form.mnuSetup.Enabled))
+    End Sub
+
+    <Fact>
     Public Sub AProfileOptionCopiesTheValuesReadIntoTheSendBoxes()
         ConnectOn(5)
         SendToUnit("A2_2222", "B2_22", "M2_2200", "N2_2", "T2_20")
