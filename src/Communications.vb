@@ -90,7 +90,7 @@ Module Communications
             frmMain.SerialPort1.Write(Chr(13))
             Pause(0.2)
             OBRIDEX50 = Not BufferHasData()
-            If OBRIDEX50 = False Then ReceiveAscii()
+            ReceiveAscii()
         End If
 
         Return True
