@@ -427,9 +427,7 @@ Partial Public Class frmMain
 
 
         ' Stale bytes are drained so that they are not read as the reply to the first query.
-        If Communications.BufferHasData() = True Then
-            Communications.ReceiveAscii()
-        End If
+        Communications.ReceiveAscii()
 
 
         '*** ACCEL *******************************************************
@@ -666,9 +664,7 @@ Partial Public Class frmMain
 
 
         ' Stale bytes are drained so that they are not read as the reply to the first query.
-        If Communications.BufferHasData() = True Then
-            Communications.ReceiveAscii()
-        End If
+        Communications.ReceiveAscii()
 
 
         '*** ACCEL *******************************************************
@@ -848,9 +844,7 @@ Partial Public Class frmMain
 
 
         ' Stale bytes are drained so that they are not read as the reply to the first query.
-        If Communications.BufferHasData() = True Then
-            Communications.ReceiveAscii()
-        End If
+        Communications.ReceiveAscii()
 
 
         '*** ACCEL *******************************************************
@@ -1049,9 +1043,7 @@ Partial Public Class frmMain
 
 
         ' Stale bytes are drained so that they are not read as the reply to the first query.
-        If Communications.BufferHasData() = True Then
-            Communications.ReceiveAscii()
-        End If
+        Communications.ReceiveAscii()
 
 
         '*** ACCEL *******************************************************
