@@ -98,9 +98,9 @@ Partial Public Class frmMain
 
         Communications.Cancel = False
 
-        ' Show returns without waiting for the settings form to close. The test below therefore
-        ' sees Cancel as it stands when Show returns.
-        Call frmCommSettings.Show()
+        ' ShowDialog returns when the settings form closes, so the test below sees Cancel as the
+        ' form left it.
+        Call frmCommSettings.ShowDialog()
 
         If Communications.Cancel = False Then
             ' The port is closed so that new settings take effect on the next connect.
