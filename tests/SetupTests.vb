@@ -49,38 +49,35 @@ Public Class SetupTests
         Assert.Single(Shown(), Function(m) m.StartsWith("The unit did not CONNECT"))
     End Sub
 
-    ''' <summary>
-    ''' Opens Communication Settings, which waits for its form to close, without waiting for it here.
-    ''' </summary>
-    Private Function OpenCommSettings() As App.frmCommSettings
-        Form.BeginInvoke(New Action(Sub() Form.mnuCommSettings.PerformClick()))
-        Return Ui(Function() App.My.MyProject.Forms.frmCommSettings)
-    End Function
-
     <Fact>
     Public Sub CommunicationSettingsOkSavesThePortAndCancelDoesNot()
         ConnectOn(0)
         Dim File As String = IO.Path.Combine(ProgramDir(), "CommPort.txt")
 
-        Dim Settings As App.frmCommSettings = OpenCommSettings()
+        ' The menu waits for the settings form to close, so it is clicked without waiting here.
+        Dim Dialog As IAsyncResult = Form.BeginInvoke(New Action(Sub() Form.mnuCommSettings.PerformClick()))
+        Dim Settings As App.frmCommSettings = Ui(Function() App.My.MyProject.Forms.frmCommSettings)
         Assert.Equal(ProgramPort, Ui(Function() Settings.txtCommPort.Text))
         Ui(Sub()
                Settings.txtCommPort.Text = "/dev/ttyS9"
                Settings.cmdCancel.PerformClick()
            End Sub)
-        Assert.Equal("Connected", Ui(Function() Form.lblConnected.Text))
+        Form.EndInvoke(Dialog)
         Assert.True(App.Communications.Cancel)
         Assert.True(App.Communications.Connected)
+        Assert.Equal("Connected", Ui(Function() Form.lblConnected.Text))
         Assert.Equal(ProgramPort, App.Communications.Comport)
 
-        Settings = OpenCommSettings()
+        Dialog = Form.BeginInvoke(New Action(Sub() Form.mnuCommSettings.PerformClick()))
+        Settings = Ui(Function() App.My.MyProject.Forms.frmCommSettings)
         Assert.Equal(ProgramPort, Ui(Function() Settings.txtCommPort.Text))
         Ui(Sub()
                Settings.txtCommPort.Text = "/dev/ttyS7"
                Settings.cmdOK.PerformClick()
            End Sub)
-        Assert.Equal("Not Connected", Ui(Function() Form.lblConnected.Text))
+        Form.EndInvoke(Dialog)
         Assert.False(App.Communications.Connected)
+        Assert.Equal("Not Connected", Ui(Function() Form.lblConnected.Text))
         Assert.Equal("/dev/ttyS7", App.Communications.Comport)
         Assert.Equal("/dev/ttyS7", IO.File.ReadAllText(File).Trim())
         Assert.Empty(Shown())
