@@ -326,13 +326,13 @@ Partial Public Class frmMain
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
-        ' Only the first character is compared, against "1", "2" and "4". Every other reply,
-        ' including an empty one, checks the 8 option. The label below shows the raw reply text.
-        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+        ' Only the first character is compared, against the codes "0", "1" and "2". Every other
+        ' reply, including an empty one, checks the 8 option. The label below shows the raw reply text.
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "0") Then
             optRes1SMPG10.Checked = True
-        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
             optRes2SMPG10.Checked = True
-        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "4") Then
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
             optRes4SMPG10.Checked = True
         Else
             optRes8SMPG10.Checked = True
@@ -562,7 +562,7 @@ Partial Public Class frmMain
 
         '*** Send the command.
         '*** Command   = @01VR
-        '*** Response  = 1, 2, 4 or 8
+        '*** Response  = 0 = 1/1, 1 = 2/1, 2 = 4/1, 3 = 8/1
 
         SerialPort1.Write("@" & Communications.Axis & "VR")
         SerialPort1.Write(Chr(13))
@@ -572,11 +572,11 @@ Partial Public Class frmMain
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
-        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "0") Then
             optRes1SMPG20.Checked = True
-        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
             optRes2SMPG20.Checked = True
-        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "4") Then
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
             optRes4SMPG20.Checked = True
         Else
             optRes8SMPG20.Checked = True
@@ -963,7 +963,7 @@ Partial Public Class frmMain
 
         '*** Send the command.
         '*** Command   = @01VR
-        '*** Response  = 1, 2, 4 or 8
+        '*** Response  = 0 = 1/1, 1 = 2/1, 2 = 4/1, 3 = 8/1
 
         SerialPort1.Write("@" & Communications.Axis & "VR")
         SerialPort1.Write(Chr(13))
@@ -973,11 +973,11 @@ Partial Public Class frmMain
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
-        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
+        If (Microsoft.VisualBasic.Left(ReturnStr, 1) = "0") Then
             optRes1OBRIDEX10.Checked = True
-        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "1") Then
             optRes2OBRIDEX10.Checked = True
-        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "4") Then
+        ElseIf (Microsoft.VisualBasic.Left(ReturnStr, 1) = "2") Then
             optRes4OBRIDEX10.Checked = True
         Else
             optRes8OBRIDEX10.Checked = True
@@ -1386,13 +1386,13 @@ Partial Public Class frmMain
             ReturnStr = Communications.ReceiveAscii()
             ReturnStr = ReturnStr.Trim
 
-            ' Only the first character is matched, against "1", "2" and "4". Any other reply
-            ' checks the 8 option, and the label shows the raw reply.
-            If Microsoft.VisualBasic.Left(ReturnStr, 1) = "1" Then
+            ' Only the first character is matched, against the codes "0", "1" and "2". Any other
+            ' reply checks the 8 option, and the label shows the raw reply.
+            If Microsoft.VisualBasic.Left(ReturnStr, 1) = "0" Then
                 optRes1OBRIDEX30.Checked = True
-            ElseIf Microsoft.VisualBasic.Left(ReturnStr, 1) = "2" Then
+            ElseIf Microsoft.VisualBasic.Left(ReturnStr, 1) = "1" Then
                 optRes2OBRIDEX30.Checked = True
-            ElseIf Microsoft.VisualBasic.Left(ReturnStr, 1) = "4" Then
+            ElseIf Microsoft.VisualBasic.Left(ReturnStr, 1) = "2" Then
                 optRes4OBRIDEX30.Checked = True
             Else
                 optRes8OBRIDEX30.Checked = True

@@ -60,7 +60,7 @@ Public Class Obridex10Tests
                      FirstFrames(Sub() Form.optCCWSMSI10.PerformClick(), Sub() Form.optRCYesOBRIDEX10.PerformClick(), Sub() Form.optRes2OBRIDEX10.PerformClick(),
                                  Sub() Form.optRes4OBRIDEX10.PerformClick(), Sub() Form.optRes8OBRIDEX10.PerformClick(),
                                  Sub() Form.optCWSMSI10.PerformClick(), Sub() Form.optRCNoOBRIDEX10.PerformClick(), Sub() Form.optRes1OBRIDEX10.PerformClick()))
-        Assert.Equal({"Direction: CW", "Reduced Current: OFF", "Microstep Resolution: 1"}, Texts(Form.lblVerifyDirectionOBRIDEX10, Form.lblVerifyCurrentOBRIDEX10, Form.lblVerifyMicrostepOBRIDEX10))
+        Assert.Equal({"Direction: CW", "Reduced Current: OFF", "Microstep Resolution: 0"}, Texts(Form.lblVerifyDirectionOBRIDEX10, Form.lblVerifyCurrentOBRIDEX10, Form.lblVerifyMicrostepOBRIDEX10))
     End Sub
 
 End Class

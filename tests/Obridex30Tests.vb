@@ -9,7 +9,7 @@ Public Class Obridex30Tests
         ConnectOn(5)
         SendToUnit("A1_1500", "B1_15", "M1_15000", "N1_150", "T1_15", "-", "R4")
         Ui(Sub() Form.cmdVerifyParametersOBRIDEX30.PerformClick())
-        Assert.Equal({"Motion Profile: 1", "Acceleration: 1500", "Base Speed: 15", "Max Speed: 15000", "Index Number: 150", "Complete Time: 15", "Direction: CCW", "Microstep Resolution: 4", "Error Code: 0"},
+        Assert.Equal({"Motion Profile: 1", "Acceleration: 1500", "Base Speed: 15", "Max Speed: 15000", "Index Number: 150", "Complete Time: 15", "Direction: CCW", "Microstep Resolution: 2", "Error Code: 0"},
                      Texts(Form.lblProfileOBRIDEX30, Form.lblVerifyAccelOBRIDEX30, Form.lblVerifyBaseOBRIDEX30, Form.lblVerifyMaxOBRIDEX30, Form.lblVerifyIndexOBRIDEX30, Form.lblVerifyCompleteOBRIDEX30, Form.lblVerifyDirectionOBRIDEX30, Form.lblVerifyMicrostepOBRIDEX30, Form.lblErrorOBRIDEX30))
         Assert.True(Ui(Function() Form.optCCWSMSI30.Checked AndAlso Form.optRes4OBRIDEX30.Checked AndAlso Form.cmdVerifyParametersOBRIDEX30.Enabled AndAlso Form.cmdGoOBRIDEX30.Enabled))
         Assert.Equal({"@0VA1", "@0VB1", "@0VM1", "@0VN1", "@0VT1", "@0V+", "@0VR", "@0!"}, Received())
@@ -87,7 +87,8 @@ Public Class Obridex30Tests
         Assert.Equal({"@0-", "@0+", "@0R2", "@0R4", "@0R8", "@0R1"},
                      FirstFrames(Sub() Form.optCCWSMSI30.PerformClick(), Sub() Form.optCWSMSI30.PerformClick(),
                                  Sub() Form.optRes2OBRIDEX30.PerformClick(), Sub() Form.optRes4OBRIDEX30.PerformClick(), Sub() Form.optRes8OBRIDEX30.PerformClick(), Sub() Form.optRes1OBRIDEX30.PerformClick()))
-        Assert.Equal({"Direction: CW", "Microstep Resolution: 1"}, Texts(Form.lblVerifyDirectionOBRIDEX30, Form.lblVerifyMicrostepOBRIDEX30))
+        Assert.Equal({"Direction: CW", "Microstep Resolution: 0"}, Texts(Form.lblVerifyDirectionOBRIDEX30, Form.lblVerifyMicrostepOBRIDEX30))
+        Assert.True(Ui(Function() Form.optRes1OBRIDEX30.Checked))
     End Sub
 
     <Fact>

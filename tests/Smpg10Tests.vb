@@ -9,7 +9,7 @@ Public Class Smpg10Tests
         ConnectOn(0)
         SendToUnit("A1_200", "B1_90", "M1_900", "-", "C1", "R2", "D1")
         Ui(Sub() Form.cmdVerifyParametersSMPG10.PerformClick())
-        Assert.Equal({"Speed Profile: 1", "Acceleration: 200", "Base Speed: 90", "Max Speed: 900", "Direction: CCW", "Reduced Current: ON", "Microstep Resolution: 2", "Ramp Down: YES", "Error Code: 0"},
+        Assert.Equal({"Speed Profile: 1", "Acceleration: 200", "Base Speed: 90", "Max Speed: 900", "Direction: CCW", "Reduced Current: ON", "Microstep Resolution: 1", "Ramp Down: YES", "Error Code: 0"},
                      Texts(Form.lblProfileSMPG10, Form.lblVerifyAccelSMPG10, Form.lblVerifyBaseSMPG10, Form.lblVerifyMaxSMPG10, Form.lblVerifyDirectionSMPG10, Form.lblVerifyCurrentSMPG10, Form.lblVerifyMicrostepSMPG10, Form.lblVerifyRampSMPG10, Form.lblErrorSMPG10))
         Assert.True(Ui(Function() Form.optCCWSMPG10.Checked AndAlso Form.optRCYesSMPG10.Checked AndAlso Form.optRes2SMPG10.Checked))
         Assert.True(Ui(Function() Form.cmdVerifyParametersSMPG10.Enabled AndAlso Form.cmdGoSMPG10.Enabled AndAlso Form.mnuFile.Enabled AndAlso Not Form.FromVerify))
@@ -71,7 +71,8 @@ Public Class Smpg10Tests
                      FirstFrames(Sub() Form.optCCWSMPG10.PerformClick(), Sub() Form.optCWSMPG10.PerformClick(), Sub() Form.optRCYesSMPG10.PerformClick(), Sub() Form.optRCNoSMPG10.PerformClick(),
                                  Sub() Form.optRes2SMPG10.PerformClick(), Sub() Form.optRes4SMPG10.PerformClick(), Sub() Form.optRes8SMPG10.PerformClick(), Sub() Form.optRes1SMPG10.PerformClick(),
                                  Sub() Form.optRampDownYesSMPG10.PerformClick(), Sub() Form.optRampDownNoSMPG10.PerformClick()))
-        Assert.Equal({"Direction: CW", "Reduced Current: OFF", "Microstep Resolution: 1", "Ramp Down: NO"}, Texts(Form.lblVerifyDirectionSMPG10, Form.lblVerifyCurrentSMPG10, Form.lblVerifyMicrostepSMPG10, Form.lblVerifyRampSMPG10))
+        Assert.Equal({"Direction: CW", "Reduced Current: OFF", "Microstep Resolution: 0", "Ramp Down: NO"}, Texts(Form.lblVerifyDirectionSMPG10, Form.lblVerifyCurrentSMPG10, Form.lblVerifyMicrostepSMPG10, Form.lblVerifyRampSMPG10))
+        Assert.True(Ui(Function() Form.optRes1SMPG10.Checked))
     End Sub
 
 End Class

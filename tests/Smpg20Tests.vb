@@ -45,7 +45,7 @@ Public Class Smpg20Tests
                      FirstFrames(Sub() Form.optAnalogOnSMPG20.PerformClick(), Sub() Form.optAnalogOffSMPG20.PerformClick(), Sub() Form.optRCYesSMPG20.PerformClick(), Sub() Form.optRCNoSMPG20.PerformClick(),
                                  Sub() Form.optRes2SMPG20.PerformClick(), Sub() Form.optRes4SMPG20.PerformClick(), Sub() Form.optRes8SMPG20.PerformClick(), Sub() Form.optRes1SMPG20.PerformClick(),
                                  Sub() Form.optRampDownYesSMPG20.PerformClick(), Sub() Form.optRampDownNoSMPG20.PerformClick()))
-        Assert.Equal({"Analog Speed: OFF", "Reduced Current: OFF", "Microstep Resolution: 1", "Ramp Down: NO"}, Texts(Form.lblVerifyAnalogSpeedSMPG20, Form.lblVerifyCurrentSMPG20, Form.lblVerifyMicrostepSMPG20, Form.lblVerifyRampSMPG20))
+        Assert.Equal({"Analog Speed: OFF", "Reduced Current: OFF", "Microstep Resolution: 0", "Ramp Down: NO"}, Texts(Form.lblVerifyAnalogSpeedSMPG20, Form.lblVerifyCurrentSMPG20, Form.lblVerifyMicrostepSMPG20, Form.lblVerifyRampSMPG20))
     End Sub
 
     <Fact>

@@ -9,7 +9,7 @@ Public Class VerifyTests
         Ui(Sub() Form.optProfile2SMPG20.PerformClick())
         SendToUnit("A2_77", "B2_300", "M2_9000", "L2_400", "U2_800", "E1", "C1", "R4", "D1")
         Ui(Sub() Form.cmdVerifyParametersSMPG20.PerformClick())
-        Assert.Equal({"Speed Profile: 2", "Acceleration: 77", "Base Speed: 300", "Max Speed: 9000", "Lower Analog Speed: 400", "Upper Analog Speed: 800", "Analog Speed: ON", "Reduced Current: ON", "Microstep Resolution: 4", "Ramp Down: YES", "Error Code: 0"},
+        Assert.Equal({"Speed Profile: 2", "Acceleration: 77", "Base Speed: 300", "Max Speed: 9000", "Lower Analog Speed: 400", "Upper Analog Speed: 800", "Analog Speed: ON", "Reduced Current: ON", "Microstep Resolution: 2", "Ramp Down: YES", "Error Code: 0"},
                      Ui(Function() {Form.lblProfileSMPG20.Text, Form.lblVerifyAccelSMPG20.Text, Form.lblVerifyBaeSMPG20.Text, Form.lblVerifyMaxSMPG20.Text, Form.lblVerifyLowerSMPG20.Text, Form.lblUpperInfoSMPG20.Text, Form.lblVerifyAnalogSpeedSMPG20.Text, Form.lblVerifyCurrentSMPG20.Text, Form.lblVerifyMicrostepSMPG20.Text, Form.lblVerifyRampSMPG20.Text, Form.lblErrorSMPG20.Text}))
         Assert.True(Ui(Function() Form.optAnalogOnSMPG20.Checked AndAlso Form.optRCYesSMPG20.Checked AndAlso Form.optRes4SMPG20.Checked))
         Assert.Equal({"@0VA2", "@0VB2", "@0VM2", "@0VL2", "@0VU2", "@0VE", "@0VC", "@0VR", "@0VD", "@0!"}, Received())
@@ -32,7 +32,7 @@ Public Class VerifyTests
         Ui(Sub() Form.optProfile3OBRIDEX10.PerformClick())
         SendToUnit("A3_800", "B3_60", "M3_7000", "N3_123456", "-", "C1", "R2")
         Ui(Sub() Form.cmdVerifyParametersOBRIDEX10.PerformClick())
-        Assert.Equal({"Motion Profile: 3", "Acceleration: 800", "Base Speed: 60", "Max Speed: 7000", "Index Number: 123456", "Direction: CCW", "Reduced Current: ON", "Microstep Resolution: 2", "Error Code: 0"},
+        Assert.Equal({"Motion Profile: 3", "Acceleration: 800", "Base Speed: 60", "Max Speed: 7000", "Index Number: 123456", "Direction: CCW", "Reduced Current: ON", "Microstep Resolution: 1", "Error Code: 0"},
                      Ui(Function() {Form.lblProfileOBRIDEX10.Text, Form.lblVerifyAccelOBRIDEX10.Text, Form.lblVerifyBaseOBRIDEX10.Text, Form.lblVerifyMaxOBRIDEX10.Text, Form.lblVerifyIndexOBRIDEX10.Text, Form.lblVerifyDirectionOBRIDEX10.Text, Form.lblVerifyCurrentOBRIDEX10.Text, Form.lblVerifyMicrostepOBRIDEX10.Text, Form.lblErrorOBRIDEX10.Text}))
         Assert.True(Ui(Function() Form.optCCWSMSI10.Checked AndAlso Form.optRCYesOBRIDEX10.Checked AndAlso Form.optRes2OBRIDEX10.Checked))
     End Sub

@@ -13,7 +13,8 @@ Module MotorUnit
     ' Per profile (1 to 4): A accel, B base, M max, N index, T complete time, L lower and U upper
     ' analog speed, keyed by letter and profile, e.g. "A1".
     ReadOnly Values As New Dictionary(Of String, String)
-    ' Unit-wide: + direction (1 = CW), C reduced current, R microstep, D ramp down, E analog speed.
+    ' Unit-wide: + direction (1 = CW), C reduced current, R microstep (set as 1, 2, 4 or 8, answered
+    ' to VR as its code, 0 to 3), D ramp down, E analog speed.
     ReadOnly Settings As New Dictionary(Of String, String) From {{"+", "1"}, {"C", "0"}, {"R", "1"}, {"D", "0"}, {"E", "0"}}
     Dim ErrorCode As String = "0"
 
@@ -77,7 +78,7 @@ Module MotorUnit
             Case "V"c
                 Dim Key As String = Cmd.Substring(1)
                 If Values.ContainsKey(Key) Then Return Values(Key)
-                If Settings.ContainsKey(Key) AndAlso Not (OBRIDEX50 And Key = "R") Then Return Settings(Key)
+                If Settings.ContainsKey(Key) AndAlso Not (OBRIDEX50 And Key = "R") Then Return If(Key = "R", CStr("1248".IndexOf(Settings(Key))), Settings(Key))
             Case Else
                 Dim Key As String = Cmd(0)
                 If Cmd.Length = 2 AndAlso Settings.ContainsKey(Key) AndAlso Key <> "+" AndAlso Not (OBRIDEX50 And Key = "R") AndAlso IsValidSetting(Key, Cmd(1)) Then
