@@ -460,11 +460,11 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' Index allows 0. Val of empty text is 0, so an empty box passes both limits, and the line
+    ''' Index allows 0. An empty box, which Val reads as 0, is held to the lower limit, so no line
     ''' goes out with nothing between the underscore and CR.
     ''' </summary>
     Private Sub cmdSendIndexOBRIDEX30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendIndexOBRIDEX30.Click
-        If Val(txtSendIndexOBRIDEX30.Text) < 0 Then
+        If txtSendIndexOBRIDEX30.Text = "" Or Val(txtSendIndexOBRIDEX30.Text) < 0 Then
             MsgBox("Waring: The Index Number lower limit is 0", vbExclamation)
             Exit Sub
         End If

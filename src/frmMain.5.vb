@@ -138,7 +138,7 @@ Partial Public Class frmMain
     Private Sub txtSendIndexOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendIndexOBRIDEX30.Leave
         Dim Length As Integer
         Dim CharPos As Integer
-        If Val(txtSendIndexOBRIDEX30.Text) < 0 Then
+        If txtSendIndexOBRIDEX30.Text = "" Or Val(txtSendIndexOBRIDEX30.Text) < 0 Then
             MsgBox("Waring: The Index Number lower limit is 0", MsgBoxStyle.Exclamation)
             Exit Sub
         End If

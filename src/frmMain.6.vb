@@ -89,7 +89,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdSendIndexOBRIDEX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendIndexOBRIDEX10.Click
-        If Val(txtSendIndexOBRIDEX10.Text) < 0 Then
+        If txtSendIndexOBRIDEX10.Text = "" Or Val(txtSendIndexOBRIDEX10.Text) < 0 Then
             MsgBox("Waring: The Index Number lower limit is 0", vbExclamation)
             Exit Sub
         End If
@@ -431,7 +431,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdSendIndexOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendIndexOBRIDEX20.Click
-        If Val(txtSendIndexOBRIDEX20.Text) < 0 Then
+        If txtSendIndexOBRIDEX20.Text = "" Or Val(txtSendIndexOBRIDEX20.Text) < 0 Then
             MsgBox("Waring: The Index Number lower limit is 0", vbExclamation)
             Exit Sub
         End If
