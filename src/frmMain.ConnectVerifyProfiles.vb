@@ -415,7 +415,7 @@ Partial Public Class frmMain
         '*** Reset labels
         lblProfileSMPG20.Text = "Speed Profile: " & Communications.Profile
         lblVerifyAccelSMPG20.Text = "Acceleration: "
-        lblVerifyBaeSMPG20.Text = "Base Speed: "
+        lblVerifyBaseSMPG20.Text = "Base Speed: "
         lblVerifyMaxSMPG20.Text = "Max Speed: "
         lblVerifyLowerSMPG20.Text = "Lower Analog Speed: "
         lblUpperInfoSMPG20.Text = "Upper Analog Speed: "
@@ -460,7 +460,7 @@ Partial Public Class frmMain
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
-        lblVerifyBaeSMPG20.Text = "Base Speed: " & ReturnStr
+        lblVerifyBaseSMPG20.Text = "Base Speed: " & ReturnStr
 
         '*** MAX *********************************************************
 

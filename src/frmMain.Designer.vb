@@ -82,7 +82,7 @@ Partial Class frmMain
         Me.lblVerifyAccelSMPG20 = New System.Windows.Forms.Label()
         Me.lblProfileSMPG20 = New System.Windows.Forms.Label()
         Me.lblVerifyMaxSMPG20 = New System.Windows.Forms.Label()
-        Me.lblVerifyBaeSMPG20 = New System.Windows.Forms.Label()
+        Me.lblVerifyBaseSMPG20 = New System.Windows.Forms.Label()
         Me.cmdVerifyParametersSMPG20 = New System.Windows.Forms.Button()
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
         Me.Label22 = New System.Windows.Forms.Label()
@@ -226,7 +226,7 @@ Partial Class frmMain
         Me.optProfile1OBRIDEX20 = New System.Windows.Forms.RadioButton()
         Me.txtSendMaxOBRIDEX20 = New System.Windows.Forms.TextBox()
         Me.txtSendBaseOBRIDEX20 = New System.Windows.Forms.TextBox()
-        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.txtSendAccelOBRIDEX20 = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.cmdSendAccelOBRIDEX20 = New System.Windows.Forms.Button()
         Me.cmdSendBaseOBRIDEX20 = New System.Windows.Forms.Button()
@@ -1019,7 +1019,7 @@ Partial Class frmMain
         Me.GroupBox7.Controls.Add(Me.lblVerifyAccelSMPG20)
         Me.GroupBox7.Controls.Add(Me.lblProfileSMPG20)
         Me.GroupBox7.Controls.Add(Me.lblVerifyMaxSMPG20)
-        Me.GroupBox7.Controls.Add(Me.lblVerifyBaeSMPG20)
+        Me.GroupBox7.Controls.Add(Me.lblVerifyBaseSMPG20)
         Me.GroupBox7.Controls.Add(Me.cmdVerifyParametersSMPG20)
         Me.GroupBox7.Location = New System.Drawing.Point(473, 3)
         Me.GroupBox7.Name = "GroupBox7"
@@ -1127,15 +1127,15 @@ Partial Class frmMain
         Me.lblVerifyMaxSMPG20.TabIndex = 22
         Me.lblVerifyMaxSMPG20.Text = "Max Speed"
         '
-        'lblVerifyBaeSMPG20
+        'lblVerifyBaseSMPG20
         '
-        Me.lblVerifyBaeSMPG20.AutoSize = True
-        Me.lblVerifyBaeSMPG20.Font = New System.Drawing.Font("Arial", 8.5!, System.Drawing.FontStyle.Bold)
-        Me.lblVerifyBaeSMPG20.Location = New System.Drawing.Point(26, 55)
-        Me.lblVerifyBaeSMPG20.Name = "lblVerifyBaeSMPG20"
-        Me.lblVerifyBaeSMPG20.Size = New System.Drawing.Size(75, 15)
-        Me.lblVerifyBaeSMPG20.TabIndex = 21
-        Me.lblVerifyBaeSMPG20.Text = "Base Speed"
+        Me.lblVerifyBaseSMPG20.AutoSize = True
+        Me.lblVerifyBaseSMPG20.Font = New System.Drawing.Font("Arial", 8.5!, System.Drawing.FontStyle.Bold)
+        Me.lblVerifyBaseSMPG20.Location = New System.Drawing.Point(26, 55)
+        Me.lblVerifyBaseSMPG20.Name = "lblVerifyBaseSMPG20"
+        Me.lblVerifyBaseSMPG20.Size = New System.Drawing.Size(75, 15)
+        Me.lblVerifyBaseSMPG20.TabIndex = 21
+        Me.lblVerifyBaseSMPG20.Text = "Base Speed"
         '
         'cmdVerifyParametersSMPG20
         '
@@ -2600,7 +2600,7 @@ Partial Class frmMain
         Me.GroupBox26.Controls.Add(Me.optProfile1OBRIDEX20)
         Me.GroupBox26.Controls.Add(Me.txtSendMaxOBRIDEX20)
         Me.GroupBox26.Controls.Add(Me.txtSendBaseOBRIDEX20)
-        Me.GroupBox26.Controls.Add(Me.TextBox18)
+        Me.GroupBox26.Controls.Add(Me.txtSendAccelOBRIDEX20)
         Me.GroupBox26.Controls.Add(Me.Label7)
         Me.GroupBox26.Controls.Add(Me.cmdSendAccelOBRIDEX20)
         Me.GroupBox26.Controls.Add(Me.cmdSendBaseOBRIDEX20)
@@ -2718,13 +2718,13 @@ Partial Class frmMain
         Me.txtSendBaseOBRIDEX20.TabIndex = 13
         Me.txtSendBaseOBRIDEX20.Text = "500"
         '
-        'TextBox18
+        'txtSendAccelOBRIDEX20
         '
-        Me.TextBox18.Location = New System.Drawing.Point(145, 85)
-        Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Size = New System.Drawing.Size(80, 21)
-        Me.TextBox18.TabIndex = 11
-        Me.TextBox18.Text = "10000"
+        Me.txtSendAccelOBRIDEX20.Location = New System.Drawing.Point(145, 85)
+        Me.txtSendAccelOBRIDEX20.Name = "txtSendAccelOBRIDEX20"
+        Me.txtSendAccelOBRIDEX20.Size = New System.Drawing.Size(80, 21)
+        Me.txtSendAccelOBRIDEX20.TabIndex = 11
+        Me.txtSendAccelOBRIDEX20.Text = "10000"
         '
         'Label7
         '

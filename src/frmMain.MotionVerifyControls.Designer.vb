@@ -40,7 +40,7 @@ Partial Class frmMain
     Friend WithEvents optProfile1OBRIDEX20 As System.Windows.Forms.RadioButton
     Friend WithEvents txtSendMaxOBRIDEX20 As System.Windows.Forms.TextBox
     Friend WithEvents txtSendBaseOBRIDEX20 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSendAccelOBRIDEX20 As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents cmdSendAccelOBRIDEX20 As System.Windows.Forms.Button
     Friend WithEvents cmdSendBaseOBRIDEX20 As System.Windows.Forms.Button

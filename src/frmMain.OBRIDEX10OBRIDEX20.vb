@@ -348,11 +348,11 @@ Partial Public Class frmMain
 #Region "OBRIDEX 200"
 
     Private Sub cmdSendAccelOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendAccelOBRIDEX20.Click
-        If Val(TextBox18.Text) < 100 Then
+        If Val(txtSendAccelOBRIDEX20.Text) < 100 Then
             MsgBox("Waring: The Accel lower limit is 100", vbExclamation)
             Exit Sub
         End If
-        If Val(TextBox18.Text) > 9999999 Then
+        If Val(txtSendAccelOBRIDEX20.Text) > 9999999 Then
             MsgBox("Waring: The Accel upper limit is 9,999,999", vbExclamation)
             Exit Sub
         End If
@@ -364,8 +364,8 @@ Partial Public Class frmMain
         End If
         SerialPort1.Write("@" & Axis & "A" & Profile & "_")
         Dim I As Integer
-        For I = 1 To Len(TextBox18.Text)
-            SerialPort1.Write(Mid(TextBox18.Text, I, 1))
+        For I = 1 To Len(txtSendAccelOBRIDEX20.Text)
+            SerialPort1.Write(Mid(txtSendAccelOBRIDEX20.Text, I, 1))
         Next
         SerialPort1.Write(vbCr)
         Pause(0.5)
@@ -480,26 +480,26 @@ Partial Public Class frmMain
         cmdVerifyParametersOBRIDEX20_Click(cmdSendCompleteOBRIDEX20, New System.EventArgs)
     End Sub
 
-    Private Sub TextBox18_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox18.KeyUp
+    Private Sub TextBox18_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendAccelOBRIDEX20.KeyUp
         Dim P As Integer
         Dim Y As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(TextBox18.Text)
+        For P = 1 To Len(txtSendAccelOBRIDEX20.Text)
             Valid = False
             For Y = 0 To 9
-                If Mid(TextBox18.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+                If Mid(txtSendAccelOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
                     Valid = True
                     Exit For
                 End If
             Next
             If Valid = False Then
-                TextBox18.Text = ""
+                txtSendAccelOBRIDEX20.Text = ""
             End If
         Next
     End Sub
 
-    Private Sub TextBox18_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox18.Leave
-        cmdSendAccelOBRIDEX20_Click(TextBox18, New System.EventArgs)
+    Private Sub TextBox18_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendAccelOBRIDEX20.Leave
+        cmdSendAccelOBRIDEX20_Click(txtSendAccelOBRIDEX20, New System.EventArgs)
     End Sub
 
     Private Sub txtSendBaseOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseOBRIDEX20.KeyUp

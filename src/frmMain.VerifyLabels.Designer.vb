@@ -21,7 +21,7 @@ Partial Class frmMain
     Friend WithEvents lblVerifyAccelSMPG20 As System.Windows.Forms.Label
     Friend WithEvents lblProfileSMPG20 As System.Windows.Forms.Label
     Friend WithEvents lblVerifyMaxSMPG20 As System.Windows.Forms.Label
-    Friend WithEvents lblVerifyBaeSMPG20 As System.Windows.Forms.Label
+    Friend WithEvents lblVerifyBaseSMPG20 As System.Windows.Forms.Label
     Friend WithEvents lblErrorSMPG30 As System.Windows.Forms.Label
     Friend WithEvents lblVerifyCurrentSMPG30 As System.Windows.Forms.Label
     Friend WithEvents lblVerifyDirectionSMPG30 As System.Windows.Forms.Label

@@ -8,10 +8,10 @@ Public Class Obridex20Tests
         ConnectOn(4)
         Ui(Sub() Form.optProfile2OBRIDEX20.PerformClick())
         Assert.Equal({"@0A2_9999999", "@0M2_6000", "@0B2_5000", "@0N2_0", "@0T2_1000", "@0A2_3000", "@0B2_300", "@0M2_3000", "@0N2_30", "@0T2_1"},
-                     FirstFrames(Sub() Send(Form.TextBox18, "9999999", Form.cmdSendAccelOBRIDEX20), Sub() Send(Form.txtSendMaxOBRIDEX20, "6000", Form.cmdSendMaxOBRIDEX20),
+                     FirstFrames(Sub() Send(Form.txtSendAccelOBRIDEX20, "9999999", Form.cmdSendAccelOBRIDEX20), Sub() Send(Form.txtSendMaxOBRIDEX20, "6000", Form.cmdSendMaxOBRIDEX20),
                                  Sub() Send(Form.txtSendBaseOBRIDEX20, "5000", Form.cmdSendBaseOBRIDEX20), Sub() Send(Form.txtSendIndexOBRIDEX20, "0", Form.cmdSendIndexOBRIDEX20),
                                  Sub() Send(Form.txtSendCompleteOBRIDEX20, "1000", Form.cmdSendCompleteOBRIDEX20),
-                                 Sub() Leave(Form.TextBox18, "3000"), Sub() Leave(Form.txtSendBaseOBRIDEX20, "300"), Sub() Leave(Form.txtSendMaxOBRIDEX20, "3000"),
+                                 Sub() Leave(Form.txtSendAccelOBRIDEX20, "3000"), Sub() Leave(Form.txtSendBaseOBRIDEX20, "300"), Sub() Leave(Form.txtSendMaxOBRIDEX20, "3000"),
                                  Sub() Leave(Form.txtSendIndexOBRIDEX20, "30"), Sub() Leave(Form.txtSendCompleteOBRIDEX20, "1")))
         Assert.Equal({"Acceleration: 3000", "Base Speed: 300", "Max Speed: 3000", "Index Number: 30", "Complete Time: 1"},
                      Texts(Form.lblVerifyAccelOBRIDEX20, Form.lblVerifyBaseOBRIDEX20, Form.lblVerifyMaxOBRIDEX20, Form.lblVerifyIndexOBRIDEX20, Form.lblVerifyCompleteOBRIDEX20))
@@ -21,7 +21,7 @@ Public Class Obridex20Tests
     <Fact>
     Public Sub EachBoxKeepsOnlyDigits()
         ConnectOn(4)
-        Assert.Equal({"", "", "", "", "", "3"}, {Typed(Form.TextBox18, "3.0"), Typed(Form.txtSendBaseOBRIDEX20, "3a"), Typed(Form.txtSendMaxOBRIDEX20, "3,000"),
+        Assert.Equal({"", "", "", "", "", "3"}, {Typed(Form.txtSendAccelOBRIDEX20, "3.0"), Typed(Form.txtSendBaseOBRIDEX20, "3a"), Typed(Form.txtSendMaxOBRIDEX20, "3,000"),
                                                  Typed(Form.txtSendIndexOBRIDEX20, "+3"), Typed(Form.txtSendCompleteOBRIDEX20, "3 "), Typed(Form.txtSendCompleteOBRIDEX20, "3")})
     End Sub
 

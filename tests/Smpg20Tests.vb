@@ -14,7 +14,7 @@ Public Class Smpg20Tests
                                  Sub() Leave(Form.txtSendAccelSMPG20, "1"), Sub() Leave(Form.txtSendMaxSMPG20, "8000"), Sub() Leave(Form.txtSendBaseSMPG20, "5000"),
                                  Sub() Leave(Form.txtSendUpperSMPG20, "8000"), Sub() Leave(Form.txtSendLowerSMPG20, "5000")))
         Assert.Equal({"Acceleration: 1", "Base Speed: 5000", "Max Speed: 8000", "Lower Analog Speed: 5000", "Upper Analog Speed: 8000"},
-                     Texts(Form.lblVerifyAccelSMPG20, Form.lblVerifyBaeSMPG20, Form.lblVerifyMaxSMPG20, Form.lblVerifyLowerSMPG20, Form.lblUpperInfoSMPG20))
+                     Texts(Form.lblVerifyAccelSMPG20, Form.lblVerifyBaseSMPG20, Form.lblVerifyMaxSMPG20, Form.lblVerifyLowerSMPG20, Form.lblUpperInfoSMPG20))
         Assert.Empty(Shown())
     End Sub
 

@@ -10,7 +10,7 @@ Public Class VerifyTests
         SendToUnit("A2_77", "B2_300", "M2_9000", "L2_400", "U2_800", "E1", "C1", "R4", "D1")
         Ui(Sub() Form.cmdVerifyParametersSMPG20.PerformClick())
         Assert.Equal({"Speed Profile: 2", "Acceleration: 77", "Base Speed: 300", "Max Speed: 9000", "Lower Analog Speed: 400", "Upper Analog Speed: 800", "Analog Speed: ON", "Reduced Current: ON", "Microstep Resolution: 2", "Ramp Down: YES", "Error Code: 0"},
-                     Ui(Function() {Form.lblProfileSMPG20.Text, Form.lblVerifyAccelSMPG20.Text, Form.lblVerifyBaeSMPG20.Text, Form.lblVerifyMaxSMPG20.Text, Form.lblVerifyLowerSMPG20.Text, Form.lblUpperInfoSMPG20.Text, Form.lblVerifyAnalogSpeedSMPG20.Text, Form.lblVerifyCurrentSMPG20.Text, Form.lblVerifyMicrostepSMPG20.Text, Form.lblVerifyRampSMPG20.Text, Form.lblErrorSMPG20.Text}))
+                     Ui(Function() {Form.lblProfileSMPG20.Text, Form.lblVerifyAccelSMPG20.Text, Form.lblVerifyBaseSMPG20.Text, Form.lblVerifyMaxSMPG20.Text, Form.lblVerifyLowerSMPG20.Text, Form.lblUpperInfoSMPG20.Text, Form.lblVerifyAnalogSpeedSMPG20.Text, Form.lblVerifyCurrentSMPG20.Text, Form.lblVerifyMicrostepSMPG20.Text, Form.lblVerifyRampSMPG20.Text, Form.lblErrorSMPG20.Text}))
         Assert.True(Ui(Function() Form.optAnalogOnSMPG20.Checked AndAlso Form.optRCYesSMPG20.Checked AndAlso Form.optRes4SMPG20.Checked))
         Assert.Equal({"@0VA2", "@0VB2", "@0VM2", "@0VL2", "@0VU2", "@0VE", "@0VC", "@0VR", "@0VD", "@0!"}, Received())
     End Sub
