@@ -1794,32 +1794,32 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' The box is cleared if any character is not a digit 0–9. Str(ii) puts a leading space before
+    ''' The box is cleared if any character is not a digit 0–9. Str(Digit) puts a leading space before
     ''' non-negative numbers, and Right takes just the digit. A typed or pasted ".", "-" or space
     ''' empties the whole box.
     ''' </summary>
     Private Sub txtSendAccelSMPG10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendAccelSMPG10.KeyUp
 
         Dim i As Integer
-        Dim ii As Integer
-        Dim IsNo As Boolean
+        Dim Digit As Integer
+        Dim IsDigit As Boolean
 
         For i = 1 To Len(txtSendAccelSMPG10.Text)
 
-            IsNo = False
+            IsDigit = False
 
-            For ii = 0 To 9
+            For Digit = 0 To 9
 
-                If Mid(txtSendAccelSMPG10.Text, i, 1) = Microsoft.VisualBasic.Right(Str(ii), 1) Then
-                    IsNo = True
+                If Mid(txtSendAccelSMPG10.Text, i, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
+                    IsDigit = True
                     Exit For
                 End If
 
-            Next ii
+            Next Digit
 
             ' The loop bound was fixed at the start, so after clearing, Mid returns "" for later
             ' positions. The box is cleared again without error.
-            If IsNo = False Then txtSendAccelSMPG10.Text = ""
+            If IsDigit = False Then txtSendAccelSMPG10.Text = ""
 
         Next i
 
@@ -1838,23 +1838,23 @@ Partial Public Class frmMain
     Private Sub txtSendBaseSMPG10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseSMPG10.KeyUp
 
         Dim i As Integer
-        Dim ii As Integer
-        Dim IsNo As Boolean
+        Dim Digit As Integer
+        Dim IsDigit As Boolean
 
         For i = 1 To Len(txtSendBaseSMPG10.Text)
 
-            IsNo = False
+            IsDigit = False
 
-            For ii = 0 To 9
+            For Digit = 0 To 9
 
-                If Mid(txtSendBaseSMPG10.Text, i, 1) = Microsoft.VisualBasic.Right(Str(ii), 1) Then
-                    IsNo = True
+                If Mid(txtSendBaseSMPG10.Text, i, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
+                    IsDigit = True
                     Exit For
                 End If
 
-            Next ii
+            Next Digit
 
-            If IsNo = False Then txtSendBaseSMPG10.Text = ""
+            If IsDigit = False Then txtSendBaseSMPG10.Text = ""
 
         Next i
 

@@ -114,13 +114,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendAccelOBRIDEX10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendAccelOBRIDEX10.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendAccelOBRIDEX10.Text)
+        For CharPos = 1 To Len(txtSendAccelOBRIDEX10.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendAccelOBRIDEX10.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendAccelOBRIDEX10.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -136,13 +136,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendBaseOBRIDEX10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseOBRIDEX10.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendBaseOBRIDEX10.Text)
+        For CharPos = 1 To Len(txtSendBaseOBRIDEX10.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendBaseOBRIDEX10.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendBaseOBRIDEX10.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -158,13 +158,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendMaxOBRIDEX10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxOBRIDEX10.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendMaxOBRIDEX10.Text)
+        For CharPos = 1 To Len(txtSendMaxOBRIDEX10.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendMaxOBRIDEX10.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendMaxOBRIDEX10.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -180,13 +180,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendIndexOBRIDEX10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendIndexOBRIDEX10.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendIndexOBRIDEX10.Text)
+        For CharPos = 1 To Len(txtSendIndexOBRIDEX10.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendIndexOBRIDEX10.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendIndexOBRIDEX10.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -212,9 +212,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdStopSoftOBRIDEX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopSoftOBRIDEX10.Click
-        Dim WinOpen As Boolean
+        Dim AlreadyOpen As Boolean
         If Not SerialPort1.IsOpen Then
-            WinOpen = False
+            AlreadyOpen = False
             SerialPort1.BaudRate = 38400
             SerialPort1.Parity = Parity.None
             SerialPort1.DataBits = 8
@@ -222,17 +222,17 @@ Partial Public Class frmMain
             SerialPort1.PortName = Comport
             SerialPort1.Open()
         Else
-            WinOpen = True
+            AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "S")
         SerialPort1.Write(vbCr)
-        If Not WinOpen Then SerialPort1.Close()
+        If Not AlreadyOpen Then SerialPort1.Close()
     End Sub
 
     Private Sub cmdStopAllOBRIDEX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopAllOBRIDEX10.Click
-        Dim WinOpen As Boolean
+        Dim AlreadyOpen As Boolean
         If Not SerialPort1.IsOpen Then
-            WinOpen = False
+            AlreadyOpen = False
             SerialPort1.BaudRate = 38400
             SerialPort1.Parity = Parity.None
             SerialPort1.DataBits = 8
@@ -240,11 +240,11 @@ Partial Public Class frmMain
             SerialPort1.PortName = Comport
             SerialPort1.Open()
         Else
-            WinOpen = True
+            AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "H")
         SerialPort1.Write(vbCr)
-        If Not WinOpen Then SerialPort1.Close()
+        If Not AlreadyOpen Then SerialPort1.Close()
     End Sub
 
     Private Sub optCWSMSI10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optCWSMSI10.Click
@@ -481,13 +481,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub TextBox18_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendAccelOBRIDEX20.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendAccelOBRIDEX20.Text)
+        For CharPos = 1 To Len(txtSendAccelOBRIDEX20.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendAccelOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendAccelOBRIDEX20.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -503,13 +503,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendBaseOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseOBRIDEX20.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendBaseOBRIDEX20.Text)
+        For CharPos = 1 To Len(txtSendBaseOBRIDEX20.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendBaseOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendBaseOBRIDEX20.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -525,13 +525,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendMaxOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxOBRIDEX20.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendMaxOBRIDEX20.Text)
+        For CharPos = 1 To Len(txtSendMaxOBRIDEX20.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendMaxOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendMaxOBRIDEX20.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -547,13 +547,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendIndexOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendIndexOBRIDEX20.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendIndexOBRIDEX20.Text)
+        For CharPos = 1 To Len(txtSendIndexOBRIDEX20.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendIndexOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendIndexOBRIDEX20.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -569,13 +569,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendCompleteOBRIDEX20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendCompleteOBRIDEX20.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendCompleteOBRIDEX20.Text)
+        For CharPos = 1 To Len(txtSendCompleteOBRIDEX20.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendCompleteOBRIDEX20.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendCompleteOBRIDEX20.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -601,9 +601,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdStopSoftOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopSoftOBRIDEX20.Click
-        Dim WinOpen As Boolean
+        Dim AlreadyOpen As Boolean
         If Not SerialPort1.IsOpen Then
-            WinOpen = False
+            AlreadyOpen = False
             SerialPort1.BaudRate = 38400
             SerialPort1.Parity = Parity.None
             SerialPort1.DataBits = 8
@@ -611,17 +611,17 @@ Partial Public Class frmMain
             SerialPort1.PortName = Comport
             SerialPort1.Open()
         Else
-            WinOpen = True
+            AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "S")
         SerialPort1.Write(vbCr)
-        If Not WinOpen Then SerialPort1.Close()
+        If Not AlreadyOpen Then SerialPort1.Close()
     End Sub
 
     Private Sub cmdStopAllOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopAllOBRIDEX20.Click
-        Dim WinOpen As Boolean
+        Dim AlreadyOpen As Boolean
         If Not SerialPort1.IsOpen Then
-            WinOpen = False
+            AlreadyOpen = False
             SerialPort1.BaudRate = 38400
             SerialPort1.Parity = Parity.None
             SerialPort1.DataBits = 8
@@ -629,11 +629,11 @@ Partial Public Class frmMain
             SerialPort1.PortName = Comport
             SerialPort1.Open()
         Else
-            WinOpen = True
+            AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "H")
         SerialPort1.Write(vbCr)
-        If Not WinOpen Then SerialPort1.Close()
+        If Not AlreadyOpen Then SerialPort1.Close()
     End Sub
 
     Private Sub optCWSMSI20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optCWSMSI20.Click

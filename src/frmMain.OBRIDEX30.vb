@@ -13,23 +13,23 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub txtSendBaseOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseOBRIDEX30.KeyUp
         Dim Length As Integer
-        Dim DataEntered As Boolean
+        Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
         Length = Len(txtSendBaseOBRIDEX30.Text)
         For CharPos = 1 To Length
-            DataEntered = False
+            IsDigit = False
             For Digit = 0 To 9
                 ' Str of a non-negative number starts with a space, so Right(..., 1) takes only
                 ' the digit character. For example, Str(7) is " 7", which gives "7".
                 If Mid(txtSendBaseOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
-                    DataEntered = True
+                    IsDigit = True
                     Exit For
                 End If
             Next Digit
             ' Once the text is cleared, the later passes read Mid of an empty string. That never
             ' matches a digit, so they only clear it again.
-            If DataEntered = False Then txtSendBaseOBRIDEX30.Text = ""
+            If IsDigit = False Then txtSendBaseOBRIDEX30.Text = ""
         Next CharPos
     End Sub
     ''' <summary>
@@ -72,19 +72,19 @@ Partial Public Class frmMain
 #Region "Max Speed"
     Private Sub txtSendMaxOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxOBRIDEX30.KeyUp
         Dim Length As Integer
-        Dim DataEntered As Boolean
+        Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
         Length = Len(txtSendMaxOBRIDEX30.Text)
         For CharPos = 1 To Length
-            DataEntered = False
+            IsDigit = False
             For Digit = 0 To 9
                 If Mid(txtSendMaxOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
-                    DataEntered = True
+                    IsDigit = True
                     Exit For
                 End If
             Next Digit
-            If DataEntered = False Then txtSendMaxOBRIDEX30.Text = ""
+            If IsDigit = False Then txtSendMaxOBRIDEX30.Text = ""
         Next CharPos
     End Sub
     Private Sub txtSendMaxOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendMaxOBRIDEX30.Leave
@@ -120,19 +120,19 @@ Partial Public Class frmMain
 #Region "Index Number"
     Private Sub txtSendIndexOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendIndexOBRIDEX30.KeyUp
         Dim Length As Integer
-        Dim DataEntered As Boolean
+        Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
         Length = txtSendIndexOBRIDEX30.Text.Length
         For CharPos = 1 To Length
-            DataEntered = False
+            IsDigit = False
             For Digit = 0 To 9
                 If Mid(txtSendIndexOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
-                    DataEntered = True
+                    IsDigit = True
                     Exit For
                 End If
             Next Digit
-            If DataEntered = False Then txtSendIndexOBRIDEX30.Text = ""
+            If IsDigit = False Then txtSendIndexOBRIDEX30.Text = ""
         Next CharPos
     End Sub
     Private Sub txtSendIndexOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendIndexOBRIDEX30.Leave
@@ -164,19 +164,19 @@ Partial Public Class frmMain
 #Region "Complete Number"
     Private Sub txtSendCompleteOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendCompleteOBRIDEX30.KeyUp
         Dim Length As Integer
-        Dim DataEntered As Boolean
+        Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
         Length = Len(txtSendCompleteOBRIDEX30.Text)
         For CharPos = 1 To Length
-            DataEntered = False
+            IsDigit = False
             For Digit = 0 To 9
                 If Mid(txtSendCompleteOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
-                    DataEntered = True
+                    IsDigit = True
                     Exit For
                 End If
             Next Digit
-            If DataEntered = False Then txtSendCompleteOBRIDEX30.Text = ""
+            If IsDigit = False Then txtSendCompleteOBRIDEX30.Text = ""
         Next CharPos
     End Sub
     Private Sub txtSendCompleteOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendCompleteOBRIDEX30.Leave

@@ -168,15 +168,15 @@ Partial Public Class frmMain
     ''' decimal points and separators never remain. An empty box skips the loop.
     ''' </summary>
     Private Sub txtSendAccelSMPG30_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendAccelSMPG30.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendAccelSMPG30.Text)
+        For CharPos = 1 To Len(txtSendAccelSMPG30.Text)
             Valid = False
-            For Y = 0 To 9
+            For Digit = 0 To 9
                 ' Str puts a leading space before non-negative numbers: Str(7) is " 7", and
                 ' Right(..., 1) leaves "7".
-                If Mid(txtSendAccelSMPG30.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+                If Mid(txtSendAccelSMPG30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -198,13 +198,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendBaseSMPG30_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseSMPG30.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendBaseSMPG30.Text)
+        For CharPos = 1 To Len(txtSendBaseSMPG30.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendBaseSMPG30.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendBaseSMPG30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -220,13 +220,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendMaxSMPG30_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxSMPG30.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendMaxSMPG30.Text)
+        For CharPos = 1 To Len(txtSendMaxSMPG30.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendMaxSMPG30.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendMaxSMPG30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
@@ -262,9 +262,9 @@ Partial Public Class frmMain
     Private Sub cmdStopSoftSMPG30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopSoftSMPG30.Click
         ' True when the port was already open. The handler then leaves it open, so it closes only
         ' a port it opened itself.
-        Dim WinOpen As Boolean
+        Dim AlreadyOpen As Boolean
         If Not SerialPort1.IsOpen Then
-            WinOpen = False
+            AlreadyOpen = False
             SerialPort1.BaudRate = 115200
             SerialPort1.Parity = Parity.None
             SerialPort1.DataBits = 8
@@ -274,17 +274,17 @@ Partial Public Class frmMain
             SerialPort1.PortName = Comport
             SerialPort1.Open()
         Else
-            WinOpen = True
+            AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "S")
         SerialPort1.Write(vbCr)
-        If Not WinOpen Then SerialPort1.Close()
+        If Not AlreadyOpen Then SerialPort1.Close()
     End Sub
 
     Private Sub cmdStopAllSMPG30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopAllSMPG30.Click
-        Dim WinOpen As Boolean
+        Dim AlreadyOpen As Boolean
         If Not SerialPort1.IsOpen Then
-            WinOpen = False
+            AlreadyOpen = False
             SerialPort1.BaudRate = 115200
             SerialPort1.Parity = Parity.None
             SerialPort1.DataBits = 8
@@ -292,12 +292,12 @@ Partial Public Class frmMain
             SerialPort1.PortName = Comport
             SerialPort1.Open()
         Else
-            WinOpen = True
+            AlreadyOpen = True
         End If
         ' Same open, send, close pattern as the soft stop, with H as the stop-all command.
         SerialPort1.Write("@" & Axis & "H")
         SerialPort1.Write(vbCr)
-        If Not WinOpen Then SerialPort1.Close()
+        If Not AlreadyOpen Then SerialPort1.Close()
     End Sub
 
     Private Sub optCWSMPG30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optCWSMPG30.Click
@@ -516,13 +516,13 @@ Partial Public Class frmMain
 
 
     Private Sub txtSendAccelOBRIDEX30_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendAccelOBRIDEX30.KeyUp
-        Dim P As Integer
-        Dim Y As Integer
+        Dim CharPos As Integer
+        Dim Digit As Integer
         Dim Valid As Boolean
-        For P = 1 To Len(txtSendAccelOBRIDEX30.Text)
+        For CharPos = 1 To Len(txtSendAccelOBRIDEX30.Text)
             Valid = False
-            For Y = 0 To 9
-                If Mid(txtSendAccelOBRIDEX30.Text, P, 1) = Microsoft.VisualBasic.Right(Str(Y), 1) Then
+            For Digit = 0 To 9
+                If Mid(txtSendAccelOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
                     Valid = True
                     Exit For
                 End If
