@@ -36,10 +36,10 @@ Partial Public Class frmMain
 
         ' The defaults are axis "0", COM1 and profile "1". They apply when Axis.txt or
         ' CommPort.txt is absent.
-        Communications.Axis = CStr(0)
+        Communications.Axis = "0"
         lblSelectedAxis.Text = "Selected Axis: " & Communications.Axis
         Communications.Comport = "COM1"
-        Communications.Profile = CStr(1)
+        Communications.Profile = "1"
 
         If System.IO.File.Exists(AxisFile) Then
             Filestream = New System.IO.StreamReader(AxisFile)
@@ -1437,7 +1437,7 @@ Partial Public Class frmMain
         Else
             ' Profile is kept as a string and appended directly to each command, for example
             ' "VA1".
-            Communications.Profile = CStr(1)
+            Communications.Profile = "1"
             Call cmdVerifyParametersSMPG10_Click(optProfile1SMPG10, New System.EventArgs)
         End If
 
@@ -1448,7 +1448,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(2)
+            Communications.Profile = "2"
             Call cmdVerifyParametersSMPG10_Click(optProfile1SMPG10, New System.EventArgs)
         End If
 
@@ -1459,7 +1459,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(3)
+            Communications.Profile = "3"
             Call cmdVerifyParametersSMPG10_Click(optProfile1SMPG10, New System.EventArgs)
         End If
 
@@ -1469,7 +1469,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(4)
+            Communications.Profile = "4"
             Call cmdVerifyParametersSMPG10_Click(optProfile1SMPG10, New System.EventArgs)
         End If
     End Sub
@@ -1483,7 +1483,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(1)
+            Communications.Profile = "1"
             Call cmdVerifyParametersSMPG20_Click(optProfile1SMPG20, New System.EventArgs)
         End If
 
@@ -1494,7 +1494,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(2)
+            Communications.Profile = "2"
             Call cmdVerifyParametersSMPG20_Click(optProfile1SMPG20, New System.EventArgs)
         End If
 
@@ -1510,7 +1510,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(1)
+            Communications.Profile = "1"
             Call cmdVerifyParametersSMPG30_Click(optProfile1SMPG30, New System.EventArgs)
         End If
 
@@ -1521,7 +1521,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(2)
+            Communications.Profile = "2"
             Call cmdVerifyParametersSMPG30_Click(optProfile1SMPG30, New System.EventArgs)
         End If
 
@@ -1538,7 +1538,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(1)
+            Communications.Profile = "1"
             Call cmdVerifyParametersOBRIDEX10_Click(optProfile1OBRIDEX10, New System.EventArgs)
         End If
 
@@ -1549,7 +1549,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(2)
+            Communications.Profile = "2"
             Call cmdVerifyParametersOBRIDEX10_Click(optProfile1OBRIDEX10, New System.EventArgs)
         End If
 
@@ -1560,7 +1560,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(3)
+            Communications.Profile = "3"
             Call cmdVerifyParametersOBRIDEX10_Click(optProfile1OBRIDEX10, New System.EventArgs)
         End If
 
@@ -1571,7 +1571,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(4)
+            Communications.Profile = "4"
             Call cmdVerifyParametersOBRIDEX10_Click(optProfile1OBRIDEX10, New System.EventArgs)
         End If
 
@@ -1587,7 +1587,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(1)
+            Communications.Profile = "1"
             Call cmdVerifyParametersOBRIDEX20_Click(optProfile1OBRIDEX20, New System.EventArgs)
         End If
 
@@ -1598,7 +1598,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(2)
+            Communications.Profile = "2"
             Call cmdVerifyParametersOBRIDEX20_Click(optProfile1OBRIDEX10, New System.EventArgs)
         End If
 
@@ -1616,7 +1616,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(1)
+            Communications.Profile = "1"
             ' Setting ProfileUpdate makes the verify below copy the read values into the send
             ' boxes.
             Communications.ProfileUpdate = True
@@ -1630,7 +1630,7 @@ Partial Public Class frmMain
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
         Else
-            Communications.Profile = CStr(2)
+            Communications.Profile = "2"
             Communications.ProfileUpdate = True
             Call cmdVerifyParametersOBRIDEX30_Click(optProfile1OBRIDEX30, New System.EventArgs)
         End If
