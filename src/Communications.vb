@@ -54,7 +54,7 @@ Module Communications
         '*** Command   = @01!
         '*** Response  = Error Code
         frmMain.SerialPort1.Write("@" & Axis & "!")
-        frmMain.SerialPort1.Write(Chr(13))
+        frmMain.SerialPort1.Write(vbCr)
         Pause(0.2)
         If BufferHasData() = False Then Return False
         ReceiveAscii()
@@ -87,7 +87,7 @@ Module Communications
         Else
             ' An OBRIDEX50 has no microstepping and leaves the resolution query unanswered.
             frmMain.SerialPort1.Write("@" & Axis & "VR")
-            frmMain.SerialPort1.Write(Chr(13))
+            frmMain.SerialPort1.Write(vbCr)
             Pause(0.2)
             OBRIDEX50 = Not BufferHasData()
             ReceiveAscii()

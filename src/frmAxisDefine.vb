@@ -17,7 +17,7 @@ Public Class frmAxisDefine
 
         '*** Command   = @01~02 : the unit on axis 01 takes the axis 02
         frmMain.SerialPort1.Write("@" & Communications.Axis & "~" & txtNewAxis.Text.Trim)
-        frmMain.SerialPort1.Write(Chr(13))
+        frmMain.SerialPort1.Write(vbCr)
         Communications.Pause(0.5)
 
         frmAxisSelect.SelectAxis(txtNewAxis.Text.Trim)

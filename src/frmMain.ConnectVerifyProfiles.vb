@@ -206,7 +206,7 @@ Partial Public Class frmMain
         '*** Response  = >ACCEL
 
         SerialPort1.Write("@" & Communications.Axis & "VA" + Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -226,7 +226,7 @@ Partial Public Class frmMain
         '*** Response  = >BaseSpeed
 
         SerialPort1.Write("@" & Communications.Axis & "VB" + Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -243,7 +243,7 @@ Partial Public Class frmMain
         '*** Response  = >MaxSpeed
 
         SerialPort1.Write("@" & Communications.Axis & "VM" + Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -261,7 +261,7 @@ Partial Public Class frmMain
         '***           = >0 = CCW
 
         SerialPort1.Write("@" & Communications.Axis & "V+")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -289,7 +289,7 @@ Partial Public Class frmMain
         '***           = >0 = OFF
 
         SerialPort1.Write("@" & Communications.Axis & "VC")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -319,7 +319,7 @@ Partial Public Class frmMain
         '***           = >3 = 8/1
 
         SerialPort1.Write("@" & Communications.Axis & "VR")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -349,7 +349,7 @@ Partial Public Class frmMain
         '***           = >0 = No
 
         SerialPort1.Write("@" & Communications.Axis & "VD")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -372,7 +372,7 @@ Partial Public Class frmMain
         '*** Response  = >Error Code
 
         SerialPort1.Write("@" & Communications.Axis & "!")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -437,7 +437,7 @@ Partial Public Class frmMain
         '*** Response  = Accel
 
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -453,7 +453,7 @@ Partial Public Class frmMain
         '*** Response  = Base
 
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -469,7 +469,7 @@ Partial Public Class frmMain
         '*** Response  = Max
 
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -485,7 +485,7 @@ Partial Public Class frmMain
         '*** Response  = LowerAnalogSpeed
 
         SerialPort1.Write("@" & Communications.Axis & "VL" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -501,7 +501,7 @@ Partial Public Class frmMain
         '*** Response  = UpperAnalogSpeed
 
         SerialPort1.Write("@" & Communications.Axis & "VU" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -518,7 +518,7 @@ Partial Public Class frmMain
         '***           = 0 = Off
 
         SerialPort1.Write("@" & Communications.Axis & "VE")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -542,7 +542,7 @@ Partial Public Class frmMain
         '***           = 0 = Off
 
         SerialPort1.Write("@" & Communications.Axis & "VC")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -565,7 +565,7 @@ Partial Public Class frmMain
         '*** Response  = 0 = 1/1, 1 = 2/1, 2 = 4/1, 3 = 8/1
 
         SerialPort1.Write("@" & Communications.Axis & "VR")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -592,7 +592,7 @@ Partial Public Class frmMain
         '***           = 0 = No
 
         SerialPort1.Write("@" & Communications.Axis & "VD")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -613,7 +613,7 @@ Partial Public Class frmMain
         '*** Response  = Error Code
 
         SerialPort1.Write("@" & Communications.Axis & "!")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -674,7 +674,7 @@ Partial Public Class frmMain
         '*** Response  = Accel
 
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -690,7 +690,7 @@ Partial Public Class frmMain
         '*** Response  = Base
 
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -706,7 +706,7 @@ Partial Public Class frmMain
         '*** Response  = Max
 
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -723,7 +723,7 @@ Partial Public Class frmMain
         '***           = 0 = Ccw
 
         SerialPort1.Write("@" & Communications.Axis & "V+")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -747,7 +747,7 @@ Partial Public Class frmMain
         '***           = 0 = Off
 
         SerialPort1.Write("@" & Communications.Axis & "VC")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -771,7 +771,7 @@ Partial Public Class frmMain
         '***           = 0 = No
 
         SerialPort1.Write("@" & Communications.Axis & "VD")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -792,7 +792,7 @@ Partial Public Class frmMain
         '*** Response  = Error Code
 
         SerialPort1.Write("@" & Communications.Axis & "!")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -854,7 +854,7 @@ Partial Public Class frmMain
         '*** Response  = Accel
 
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -870,7 +870,7 @@ Partial Public Class frmMain
         '*** Response  = Base
 
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -886,7 +886,7 @@ Partial Public Class frmMain
         '*** Response  = Max
 
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -902,7 +902,7 @@ Partial Public Class frmMain
         '*** Response  = IndexNumber
 
         SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -919,7 +919,7 @@ Partial Public Class frmMain
         '***           = 0 = Ccw
 
         SerialPort1.Write("@" & Communications.Axis & "V+")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -943,7 +943,7 @@ Partial Public Class frmMain
         '***           = 0 = Off
 
         SerialPort1.Write("@" & Communications.Axis & "VC")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -966,7 +966,7 @@ Partial Public Class frmMain
         '*** Response  = 0 = 1/1, 1 = 2/1, 2 = 4/1, 3 = 8/1
 
         SerialPort1.Write("@" & Communications.Axis & "VR")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -992,7 +992,7 @@ Partial Public Class frmMain
         '*** Response  = Error Code
 
         SerialPort1.Write("@" & Communications.Axis & "!")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1053,7 +1053,7 @@ Partial Public Class frmMain
         '*** Response  = Accel
 
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1069,7 +1069,7 @@ Partial Public Class frmMain
         '*** Response  = Base
 
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1085,7 +1085,7 @@ Partial Public Class frmMain
         '*** Response  = Max
 
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1101,7 +1101,7 @@ Partial Public Class frmMain
         '*** Response  = IndexNumber
 
         SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1117,7 +1117,7 @@ Partial Public Class frmMain
         '*** Response  = CompleteTime
 
         SerialPort1.Write("@" & Communications.Axis & "VT" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1134,7 +1134,7 @@ Partial Public Class frmMain
         '***           = 0 = Ccw
 
         SerialPort1.Write("@" & Communications.Axis & "V+")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1158,7 +1158,7 @@ Partial Public Class frmMain
         '***           = 0 = Off
 
         SerialPort1.Write("@" & Communications.Axis & "VC")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1181,7 +1181,7 @@ Partial Public Class frmMain
         '*** Response  = Error Code
 
         SerialPort1.Write("@" & Communications.Axis & "!")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1249,7 +1249,7 @@ Partial Public Class frmMain
         ' Prompt: = > 	(LF) (CR)
         ' response: = > Acceleration value (CR) (LF)
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1270,7 +1270,7 @@ Partial Public Class frmMain
         ' Prompt = >	(LF)(CR)
         ' response: = >	velocity	(CR)(LF)
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1289,7 +1289,7 @@ Partial Public Class frmMain
         ' Prompt = >	(LF)(CR)
         ' response: = >	max_speed	(CR)(LF)
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1308,7 +1308,7 @@ Partial Public Class frmMain
         ' Prompt	= >	(LF)	(CR)
         ' response: = > ABCD	(CR)(LF)
         SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1326,7 +1326,7 @@ Partial Public Class frmMain
         ' Prompt	= >	(LF)	(CR)
         ' response: = > ABCD	(CR)(LF)
         SerialPort1.Write("@" & Communications.Axis & "VT" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1343,7 +1343,7 @@ Partial Public Class frmMain
         ' Prompt: = >	(LF) (CR)
         ' response:	= >	direction		(CR) (LF)				!1= CW		!0= CCW
         SerialPort1.Write("@" & Communications.Axis & "V+")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1379,7 +1379,7 @@ Partial Public Class frmMain
             '											!3 = 8/1
             ' request microstep resolution
             SerialPort1.Write("@" & Communications.Axis & "VR")
-            SerialPort1.Write(Chr(13))
+            SerialPort1.Write(vbCr)
 
             PauseTime = 0.05
             Communications.Pause(PauseTime)
@@ -1404,7 +1404,7 @@ Partial Public Class frmMain
 
         '' return Error Code from unit
         SerialPort1.Write("@" & Communications.Axis & "!")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
 
         PauseTime = 0.05
         Communications.Pause(PauseTime)
@@ -1681,7 +1681,7 @@ Partial Public Class frmMain
             SerialPort1.Write(Mid(txtSendAccelSMPG10.Text, i, 1))
         Next i
 
-        SerialPort1.Write(Chr(13)) ' Send CR
+        SerialPort1.Write(vbCr) ' Send CR
         ' This wait is ten times the per-query pause used in verify. It gives the unit time to
         ' store the value before the read-back below.
         Communications.Pause(0.5)
@@ -1733,7 +1733,7 @@ Partial Public Class frmMain
             SerialPort1.Write(Mid(txtSendBaseSMPG10.Text, i, 1))
         Next i
 
-        SerialPort1.Write(Chr(13)) ' Send CR
+        SerialPort1.Write(vbCr) ' Send CR
         Communications.Pause(0.5)
 
         cmdVerifyParametersSMPG10_Click(cmdSendBaseSMPG10, New System.EventArgs)
@@ -1782,7 +1782,7 @@ Partial Public Class frmMain
             SerialPort1.Write(Mid(txtSendMaxSMPG10.Text, i, 1))
         Next i
 
-        SerialPort1.Write(Chr(13)) ' Send CR
+        SerialPort1.Write(vbCr) ' Send CR
         Communications.Pause(0.5)
 
         Call cmdVerifyParametersSMPG10_Click(cmdSendMaxSMPG10, New System.EventArgs)

@@ -65,7 +65,7 @@ Partial Public Class frmMain
         For CharPos = 1 To Length
             SerialPort1.Write(Mid(txtSendBaseOBRIDEX30.Text, CharPos, 1))
         Next CharPos
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
     End Sub
 #End Region
 
@@ -113,7 +113,7 @@ Partial Public Class frmMain
         For CharPos = 1 To Length
             SerialPort1.Write(Mid(txtSendMaxOBRIDEX30.Text, CharPos, 1))
         Next CharPos
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
     End Sub
 #End Region
 
@@ -157,7 +157,7 @@ Partial Public Class frmMain
         For CharPos = 1 To Length
             SerialPort1.Write(Mid(txtSendIndexOBRIDEX30.Text, CharPos, 1))
         Next CharPos
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
     End Sub
 #End Region
 
@@ -200,7 +200,7 @@ Partial Public Class frmMain
         For CharPos = 1 To Length
             SerialPort1.Write(Mid(txtSendCompleteOBRIDEX30.Text, CharPos, 1))
         Next CharPos
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
     End Sub
 #End Region
 
@@ -215,7 +215,7 @@ Partial Public Class frmMain
         ' Go carries no "_" and no value. It uses the axis and profile currently held in
         ' Communications.
         SerialPort1.Write("@" & Communications.Axis & "G" & Communications.Profile)
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
     End Sub
 
     ''' <summary>
@@ -238,7 +238,7 @@ Partial Public Class frmMain
         End If
         ' Stop commands carry no profile, only the axis.
         SerialPort1.Write("@" & Communications.Axis & "S")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         ' The port is closed only if this handler opened it, so a session that was already open
         ' stays open.
         If OpenAlready = False Then SerialPort1.Close()
@@ -261,7 +261,7 @@ Partial Public Class frmMain
             OpenAlready = True
         End If
         SerialPort1.Write("@" & Communications.Axis & "H")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         If OpenAlready = False Then SerialPort1.Close()
     End Sub
 #End Region
@@ -279,7 +279,7 @@ Partial Public Class frmMain
         ' While FromVerify is True, the option handlers send nothing and do not start a verify.
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Communications.Axis & "+")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         ' The 0.5 pause keeps the verify call from following the direction command at once.
         Communications.Pause(0.5)
         cmdVerifyParametersOBRIDEX30_Click(optCWSMSI30, New System.EventArgs())
@@ -292,7 +292,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Communications.Axis & "-")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         Communications.Pause(0.5)
         Call cmdVerifyParametersOBRIDEX30_Click(optCCWSMSI30, New System.EventArgs())
     End Sub
@@ -305,7 +305,7 @@ Partial Public Class frmMain
         If FromVerify = True Then Exit Sub
         ' Step resolution is "R" followed by 1, 2, 4 or 8, one per option button.
         SerialPort1.Write("@" & Communications.Axis & "R1")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         Communications.Pause(0.5)
         cmdVerifyParametersOBRIDEX30_Click(optRes1OBRIDEX30, New System.EventArgs())
     End Sub
@@ -317,7 +317,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Communications.Axis & "R2")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         Communications.Pause(0.5)
         Call cmdVerifyParametersOBRIDEX30_Click(optRes2OBRIDEX30, New System.EventArgs())
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Communications.Axis & "R4")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         Communications.Pause(0.5)
         cmdVerifyParametersOBRIDEX30_Click(optRes4OBRIDEX30, New System.EventArgs())
     End Sub
@@ -341,7 +341,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Communications.Axis & "R8")
-        SerialPort1.Write(Chr(13))
+        SerialPort1.Write(vbCr)
         Communications.Pause(0.5)
         cmdVerifyParametersOBRIDEX30_Click(optRes8OBRIDEX30, New System.EventArgs())
     End Sub

@@ -44,7 +44,7 @@ Partial Public Class frmMain
         ' followed by CR.
         SerialPort1.Write("@" & Axis & "G" & Profile)
         ' Every command ends with a carriage return, sent as a separate write.
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Pause(0.5)
     End Sub
 
@@ -66,7 +66,7 @@ Partial Public Class frmMain
         End If
         ' Stop carries the axis but no profile, unlike Go.
         SerialPort1.Write("@" & Axis & "S")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         ' Only a port this handler opened is closed, so an existing connection survives the stop.
         If AlreadyOpen = False Then SerialPort1.Close()
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class frmMain
             AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "H")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         If AlreadyOpen = False Then SerialPort1.Close()
     End Sub
 
@@ -99,7 +99,7 @@ Partial Public Class frmMain
         ' click raised during a verify cannot loop back into it.
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "+")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         ' Reading the settings back with the option as sender lets the form show what the
         ' controller actually holds.
@@ -113,7 +113,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "-")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optCCWSMPG10, New System.EventArgs)
     End Sub
@@ -126,7 +126,7 @@ Partial Public Class frmMain
         If FromVerify = True Then Exit Sub
         ' This setting is C1 for yes and C0 for no, with no profile.
         SerialPort1.Write("@" & Axis & "C1")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRCYesSMPG10, New System.EventArgs)
     End Sub
@@ -138,7 +138,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "C0")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRCNoSMPG10, New System.EventArgs)
     End Sub
@@ -151,7 +151,7 @@ Partial Public Class frmMain
         If FromVerify = True Then Exit Sub
         ' Resolution is sent as R followed by 1, 2, 4 or 8, with one handler per value.
         SerialPort1.Write("@" & Axis & "R1")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRes1SMPG10, New System.EventArgs)
     End Sub
@@ -163,7 +163,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "R2")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRes2SMPG10, New System.EventArgs)
     End Sub
@@ -175,7 +175,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "R4")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRes4SMPG10, New System.EventArgs)
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "R8")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRes8SMPG10, New System.EventArgs)
     End Sub
@@ -200,7 +200,7 @@ Partial Public Class frmMain
         If FromVerify = True Then Exit Sub
         ' Ramp down is D1 for yes and D0 for no, with no profile.
         SerialPort1.Write("@" & Axis & "D1")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRampDownYesSMPG10, New System.EventArgs)
     End Sub
@@ -212,7 +212,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "D0")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG10_Click(optRampDownNoSMPG10, New System.EventArgs)
     End Sub
@@ -252,7 +252,7 @@ Partial Public Class frmMain
         For PosInString = 1 To Len(txtSendAccelSMPG20.Text) Step 1
             SerialPort1.Write(Mid(txtSendAccelSMPG20.Text, PosInString, 1))
         Next
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         ' The wait comes before the verify so the controller has taken the setting when values are
         ' read back into the form.
         Call Pause(0.5)
@@ -287,7 +287,7 @@ Partial Public Class frmMain
         For PosInString = 1 To Len(txtSendBaseSMPG20.Text) Step 1
             SerialPort1.Write(Mid(txtSendBaseSMPG20.Text, PosInString, 1))
         Next
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(cmdSendBaseSMPG20, New System.EventArgs)
     End Sub
@@ -320,7 +320,7 @@ Partial Public Class frmMain
         For PosInString = 1 To Len(txtSendMaxSMPG20.Text) Step 1
             SerialPort1.Write(Mid(txtSendMaxSMPG20.Text, PosInString, 1))
         Next
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(cmdSendMaxSMPG20, New System.EventArgs)
     End Sub
@@ -357,7 +357,7 @@ Partial Public Class frmMain
         For PosInString = 1 To Len(txtSendLowerSMPG20.Text) Step 1
             SerialPort1.Write(Mid(txtSendLowerSMPG20.Text, PosInString, 1))
         Next
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(cmdSendLowerSMPG20, New System.EventArgs)
     End Sub
@@ -387,7 +387,7 @@ Partial Public Class frmMain
         For PosInString = 1 To Len(txtSendUpperSMPG20.Text) Step 1
             SerialPort1.Write(Mid(txtSendUpperSMPG20.Text, PosInString, 1))
         Next
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(cmdSendUpperSMPG20, New System.EventArgs)
     End Sub
@@ -502,7 +502,7 @@ Partial Public Class frmMain
             Exit Sub
         End If
         SerialPort1.Write("@" & Axis & "G" & Profile)
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
     End Sub
 
@@ -522,7 +522,7 @@ Partial Public Class frmMain
             AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "S")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         If AlreadyOpen = False Then SerialPort1.Close()
     End Sub
 
@@ -540,7 +540,7 @@ Partial Public Class frmMain
             AlreadyOpen = True
         End If
         SerialPort1.Write("@" & Axis & "H")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         If AlreadyOpen = False Then SerialPort1.Close()
     End Sub
 
@@ -553,7 +553,7 @@ Partial Public Class frmMain
         If FromVerify = True Then Exit Sub
         ' The analog setting is E1 for on and E0 for off, with no profile.
         SerialPort1.Write("@" & Axis & "E1")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(optAnalogOnSMPG20, New System.EventArgs)
     End Sub
@@ -565,7 +565,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "E0")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(optAnalogOffSMPG20, New System.EventArgs)
     End Sub
@@ -577,7 +577,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "C1")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(optRCYesSMPG20, New System.EventArgs)
     End Sub
@@ -589,7 +589,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "C0")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(optRCNoSMPG20, New System.EventArgs)
     End Sub
@@ -601,7 +601,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "R1")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(optRes1SMPG20, New System.EventArgs)
     End Sub
@@ -613,7 +613,7 @@ Partial Public Class frmMain
         End If
         If FromVerify = True Then Exit Sub
         SerialPort1.Write("@" & Axis & "R2")
-        SerialPort1.Write(Chr(&HD))
+        SerialPort1.Write(vbCr)
         Call Pause(0.5)
         Call cmdVerifyParametersSMPG20_Click(optRes2SMPG20, New System.EventArgs)
     End Sub

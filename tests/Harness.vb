@@ -207,7 +207,7 @@ Public Module Harness
     Public Sub SendToUnit(ParamArray ByVal Commands() As String)
         Ui(Sub()
                For Each Command As String In Commands
-                   Form.SerialPort1.Write("@" & App.Communications.Axis & Command & Chr(13))
+                   Form.SerialPort1.Write("@" & App.Communications.Axis & Command & vbCr)
                Next
                App.Communications.Pause(0.2)
            End Sub)
