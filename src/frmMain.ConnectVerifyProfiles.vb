@@ -164,7 +164,6 @@ Partial Public Class frmMain
     Public Sub cmdVerifyParametersSMPG10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersSMPG10.Click
 
         Dim ReturnStr As String
-        Dim PauseTime As Single
 
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
@@ -208,8 +207,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VA" + Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ' Trim strips the surrounding whitespace and line endings from the reply, so only the
         ' value text is shown.
         ReturnStr = Communications.ReceiveAscii()
@@ -228,8 +226,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VB" + Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -245,8 +242,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VM" + Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -263,8 +259,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "V+")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -291,8 +286,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VC")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -321,8 +315,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VR")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -351,8 +344,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VD")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -374,8 +366,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "!")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -398,7 +389,6 @@ Partial Public Class frmMain
     Public Sub cmdVerifyParametersSMPG20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersSMPG20.Click
 
         Dim ReturnStr As String
-        Dim PauseTime As Single
 
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
@@ -439,8 +429,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -455,8 +444,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -471,8 +459,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -487,8 +474,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VL" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -503,8 +489,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VU" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -520,8 +505,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VE")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -544,8 +528,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VC")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -567,8 +550,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VR")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -594,8 +576,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VD")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -615,8 +596,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "!")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -638,7 +618,6 @@ Partial Public Class frmMain
     Public Sub cmdVerifyParametersSMPG30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersSMPG30.Click
 
         Dim ReturnStr As String
-        Dim PauseTime As Single
 
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
@@ -676,8 +655,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -692,8 +670,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -708,8 +685,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -725,8 +701,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "V+")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -749,8 +724,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VC")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -773,8 +747,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VD")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -794,8 +767,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "!")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -817,7 +789,6 @@ Partial Public Class frmMain
     Public Sub cmdVerifyParametersOBRIDEX10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersOBRIDEX10.Click
 
         Dim ReturnStr As String
-        Dim PauseTime As Single
 
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
@@ -856,8 +827,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -872,8 +842,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -888,8 +857,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -904,8 +872,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -921,8 +888,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "V+")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -945,8 +911,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VC")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -968,8 +933,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VR")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -994,8 +958,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "!")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1016,7 +979,6 @@ Partial Public Class frmMain
     Public Sub cmdVerifyParametersOBRIDEX20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVerifyParametersOBRIDEX20.Click
 
         Dim ReturnStr As String
-        Dim PauseTime As Single
 
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
@@ -1055,8 +1017,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1071,8 +1032,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1087,8 +1047,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1103,8 +1062,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1119,8 +1077,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VT" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1136,8 +1093,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "V+")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1160,8 +1116,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VC")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1183,8 +1138,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "!")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1206,7 +1160,6 @@ Partial Public Class frmMain
 
         Dim ReturnStr As String
 
-        Dim PauseTime As Single
 
         If (Communications.Connected = False) Then
             Communications.NotConnectedMessage()
@@ -1251,8 +1204,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VA" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1272,8 +1224,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VB" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1291,8 +1242,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VM" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1310,8 +1260,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VN" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1328,8 +1277,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "VT" & Communications.Profile)
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
         lblVerifyCompleteOBRIDEX30.Text = "Complete Time: " & ReturnStr
@@ -1345,8 +1293,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "V+")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
 
@@ -1381,8 +1328,7 @@ Partial Public Class frmMain
             SerialPort1.Write("@" & Communications.Axis & "VR")
             SerialPort1.Write(vbCr)
 
-            PauseTime = 0.05
-            Communications.Pause(PauseTime)
+            Communications.Pause(0.05)
             ReturnStr = Communications.ReceiveAscii()
             ReturnStr = ReturnStr.Trim
 
@@ -1406,8 +1352,7 @@ Partial Public Class frmMain
         SerialPort1.Write("@" & Communications.Axis & "!")
         SerialPort1.Write(vbCr)
 
-        PauseTime = 0.05
-        Communications.Pause(PauseTime)
+        Communications.Pause(0.05)
         ReturnStr = Communications.ReceiveAscii()
         ReturnStr = ReturnStr.Trim
         lblErrorOBRIDEX30.Text = "Error Code: " & ReturnStr

@@ -12,12 +12,10 @@ Partial Public Class frmMain
     ''' becomes "".
     ''' </summary>
     Private Sub txtSendBaseOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseOBRIDEX30.KeyUp
-        Dim Length As Integer
         Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
-        Length = Len(txtSendBaseOBRIDEX30.Text)
-        For CharPos = 1 To Length
+        For CharPos = 1 To Len(txtSendBaseOBRIDEX30.Text)
             IsDigit = False
             For Digit = 0 To 9
                 ' Str of a non-negative number starts with a space, so Right(..., 1) takes only
@@ -38,7 +36,6 @@ Partial Public Class frmMain
     ''' the lower limit of 1.
     ''' </summary>
     Private Sub txtSendBaseOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendBaseOBRIDEX30.Leave
-        Dim Length As Integer
         Dim CharPos As Integer
         If Val(txtSendBaseOBRIDEX30.Text) < 1 Then
             MsgBox("Waring: The Base Speed lower limit is 1", MsgBoxStyle.Exclamation)
@@ -61,8 +58,7 @@ Partial Public Class frmMain
         ' and then a carriage return. For example, with text 250 the digits are sent as "2", "5",
         ' "0" after the "_".
         SerialPort1.Write("@" & Communications.Axis & "B" & Communications.Profile & "_")
-        Length = Len(txtSendBaseOBRIDEX30.Text)
-        For CharPos = 1 To Length
+        For CharPos = 1 To Len(txtSendBaseOBRIDEX30.Text)
             SerialPort1.Write(Mid(txtSendBaseOBRIDEX30.Text, CharPos, 1))
         Next CharPos
         SerialPort1.Write(vbCr)
@@ -71,12 +67,10 @@ Partial Public Class frmMain
 
 #Region "Max Speed"
     Private Sub txtSendMaxOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxOBRIDEX30.KeyUp
-        Dim Length As Integer
         Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
-        Length = Len(txtSendMaxOBRIDEX30.Text)
-        For CharPos = 1 To Length
+        For CharPos = 1 To Len(txtSendMaxOBRIDEX30.Text)
             IsDigit = False
             For Digit = 0 To 9
                 If Mid(txtSendMaxOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
@@ -88,7 +82,6 @@ Partial Public Class frmMain
         Next CharPos
     End Sub
     Private Sub txtSendMaxOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendMaxOBRIDEX30.Leave
-        Dim Length As Integer
         Dim CharPos As Integer
         If Val(txtSendMaxOBRIDEX30.Text) < 1 Then
             MsgBox("Waring: The Max Speed lower limit is 1", MsgBoxStyle.Exclamation)
@@ -109,8 +102,7 @@ Partial Public Class frmMain
             Exit Sub
         End If
         SerialPort1.Write("@" & Communications.Axis & "M" & Communications.Profile & "_")
-        Length = Len(txtSendMaxOBRIDEX30.Text)
-        For CharPos = 1 To Length
+        For CharPos = 1 To Len(txtSendMaxOBRIDEX30.Text)
             SerialPort1.Write(Mid(txtSendMaxOBRIDEX30.Text, CharPos, 1))
         Next CharPos
         SerialPort1.Write(vbCr)
@@ -119,12 +111,10 @@ Partial Public Class frmMain
 
 #Region "Index Number"
     Private Sub txtSendIndexOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendIndexOBRIDEX30.KeyUp
-        Dim Length As Integer
         Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
-        Length = txtSendIndexOBRIDEX30.Text.Length
-        For CharPos = 1 To Length
+        For CharPos = 1 To txtSendIndexOBRIDEX30.Text.Length
             IsDigit = False
             For Digit = 0 To 9
                 If Mid(txtSendIndexOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
@@ -136,7 +126,6 @@ Partial Public Class frmMain
         Next CharPos
     End Sub
     Private Sub txtSendIndexOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendIndexOBRIDEX30.Leave
-        Dim Length As Integer
         Dim CharPos As Integer
         If txtSendIndexOBRIDEX30.Text = "" Or Val(txtSendIndexOBRIDEX30.Text) < 0 Then
             MsgBox("Waring: The Index Number lower limit is 0", MsgBoxStyle.Exclamation)
@@ -153,8 +142,7 @@ Partial Public Class frmMain
         End If
         ' Index and Complete use the same frame as the speeds, with the letters N and T.
         SerialPort1.Write("@" & Communications.Axis & "N" & Communications.Profile & "_")
-        Length = Len(txtSendIndexOBRIDEX30.Text)
-        For CharPos = 1 To Length
+        For CharPos = 1 To Len(txtSendIndexOBRIDEX30.Text)
             SerialPort1.Write(Mid(txtSendIndexOBRIDEX30.Text, CharPos, 1))
         Next CharPos
         SerialPort1.Write(vbCr)
@@ -163,12 +151,10 @@ Partial Public Class frmMain
 
 #Region "Complete Number"
     Private Sub txtSendCompleteOBRIDEX30_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendCompleteOBRIDEX30.KeyUp
-        Dim Length As Integer
         Dim IsDigit As Boolean
         Dim CharPos As Integer
         Dim Digit As Integer
-        Length = Len(txtSendCompleteOBRIDEX30.Text)
-        For CharPos = 1 To Length
+        For CharPos = 1 To Len(txtSendCompleteOBRIDEX30.Text)
             IsDigit = False
             For Digit = 0 To 9
                 If Mid(txtSendCompleteOBRIDEX30.Text, CharPos, 1) = Microsoft.VisualBasic.Right(Str(Digit), 1) Then
@@ -180,7 +166,6 @@ Partial Public Class frmMain
         Next CharPos
     End Sub
     Private Sub txtSendCompleteOBRIDEX30_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSendCompleteOBRIDEX30.Leave
-        Dim Length As Integer
         Dim CharPos As Integer
         If Val(txtSendCompleteOBRIDEX30.Text) < 1 Then
             MsgBox("Waring: The Complete Number lower limit is 1", MsgBoxStyle.Exclamation)
@@ -196,8 +181,7 @@ Partial Public Class frmMain
             Exit Sub
         End If
         SerialPort1.Write("@" & Communications.Axis & "T" & Communications.Profile & "_")
-        Length = Len(txtSendCompleteOBRIDEX30.Text)
-        For CharPos = 1 To Length
+        For CharPos = 1 To Len(txtSendCompleteOBRIDEX30.Text)
             SerialPort1.Write(Mid(txtSendCompleteOBRIDEX30.Text, CharPos, 1))
         Next CharPos
         SerialPort1.Write(vbCr)

@@ -6,13 +6,12 @@ Partial Public Class frmMain
     ''' character.
     ''' </summary>
     Private Sub txtSendMaxSMPG10_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxSMPG10.KeyUp
-        Dim NumberCharacters, CheckDigitPos, DigitFound As Integer
+        Dim CheckDigitPos, DigitFound As Integer
         Dim CheckDigit As Boolean
-        NumberCharacters = Len(txtSendMaxSMPG10.Text)
-        ' NumberCharacters is read once, before any clear. After a clear, the remaining passes
+        ' The loop bound is read once, before any clear. After a clear, the remaining passes
         ' read Mid of an empty string, which gives "", never matches a digit and clears again
         ' without error.
-        For CheckDigitPos = 1 To NumberCharacters Step 1
+        For CheckDigitPos = 1 To Len(txtSendMaxSMPG10.Text) Step 1
             CheckDigit = False
             For DigitFound = 0 To 9 Step 1
                 ' Str of a non-negative number has a leading space, e.g. Str(7) is " 7", so
@@ -393,10 +392,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendAccelSMPG20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendAccelSMPG20.KeyUp
-        Dim NumberCharacters, CheckDigitPos, DigitFound As Integer
+        Dim CheckDigitPos, DigitFound As Integer
         Dim CheckDigit As Boolean
-        NumberCharacters = Len(txtSendAccelSMPG20.Text)
-        For CheckDigitPos = 1 To NumberCharacters Step 1
+        For CheckDigitPos = 1 To Len(txtSendAccelSMPG20.Text) Step 1
             CheckDigit = False
             For DigitFound = 0 To 9 Step 1
                 If Mid(txtSendAccelSMPG20.Text, CheckDigitPos, 1) = Microsoft.VisualBasic.Right(Str(DigitFound), 1) Then
@@ -417,10 +415,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendBaseSMPG20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendBaseSMPG20.KeyUp
-        Dim NumberCharacters, CheckDigitPos, DigitFound As Integer
+        Dim CheckDigitPos, DigitFound As Integer
         Dim CheckDigit As Boolean
-        NumberCharacters = Len(txtSendBaseSMPG20.Text)
-        For CheckDigitPos = 1 To NumberCharacters Step 1
+        For CheckDigitPos = 1 To Len(txtSendBaseSMPG20.Text) Step 1
             CheckDigit = False
             For DigitFound = 0 To 9 Step 1
                 If Mid(txtSendBaseSMPG20.Text, CheckDigitPos, 1) = Microsoft.VisualBasic.Right(Str(DigitFound), 1) Then
@@ -437,10 +434,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendMaxSMPG20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendMaxSMPG20.KeyUp
-        Dim NumberCharacters, CheckDigitPos, DigitFound As Integer
+        Dim CheckDigitPos, DigitFound As Integer
         Dim CheckDigit As Boolean
-        NumberCharacters = Len(txtSendMaxSMPG20.Text)
-        For CheckDigitPos = 1 To NumberCharacters Step 1
+        For CheckDigitPos = 1 To Len(txtSendMaxSMPG20.Text) Step 1
             CheckDigit = False
             For DigitFound = 0 To 9 Step 1
                 If Mid(txtSendMaxSMPG20.Text, CheckDigitPos, 1) = Microsoft.VisualBasic.Right(Str(DigitFound), 1) Then
@@ -457,10 +453,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendLowerSMPG20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendLowerSMPG20.KeyUp
-        Dim NumberCharacters, CheckDigitPos, DigitFound As Integer
+        Dim CheckDigitPos, DigitFound As Integer
         Dim CheckDigit As Boolean
-        NumberCharacters = Len(txtSendLowerSMPG20.Text)
-        For CheckDigitPos = 1 To NumberCharacters Step 1
+        For CheckDigitPos = 1 To Len(txtSendLowerSMPG20.Text) Step 1
             CheckDigit = False
             For DigitFound = 0 To 9 Step 1
                 If Mid(txtSendLowerSMPG20.Text, CheckDigitPos, 1) = Microsoft.VisualBasic.Right(Str(DigitFound), 1) Then
@@ -477,10 +472,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtSendUpperSMPG20_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSendUpperSMPG20.KeyUp
-        Dim NumberCharacters, CheckDigitPos, DigitFound As Integer
+        Dim CheckDigitPos, DigitFound As Integer
         Dim CheckDigit As Boolean
-        NumberCharacters = Len(txtSendUpperSMPG20.Text)
-        For CheckDigitPos = 1 To NumberCharacters Step 1
+        For CheckDigitPos = 1 To Len(txtSendUpperSMPG20.Text) Step 1
             CheckDigit = False
             For DigitFound = 0 To 9 Step 1
                 If Mid(txtSendUpperSMPG20.Text, CheckDigitPos, 1) = Microsoft.VisualBasic.Right(Str(DigitFound), 1) Then
