@@ -1370,7 +1370,7 @@ Partial Public Class frmMain
 #End Region
 
 
-#Region "Items for selection of Mototion Profiles"
+#Region "Items for selection of Motion Profiles"
 
 
 #Region "Profiles - SMPG 100"
